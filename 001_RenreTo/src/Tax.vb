@@ -1,0 +1,2 @@
+Partial Class Tax
+End Class

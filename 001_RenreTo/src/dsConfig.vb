@@ -1,0 +1,2 @@
+Partial Class dsConfig
+End Class

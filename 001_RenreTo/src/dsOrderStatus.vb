@@ -1,0 +1,3 @@
+Partial Class dsOrderStatus
+
+End Class

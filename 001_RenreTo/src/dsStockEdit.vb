@@ -1,0 +1,8 @@
+Partial Class dsStockEdit
+
+
+    Partial Class ITEMSDataTable
+
+    End Class
+
+End Class
