@@ -13,7 +13,7 @@ namespace GalleRio
   [ClassInterface(ClassInterfaceType.None)]
   [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed | TypeLibTypeFlags.FControl)]
   [ComSourceInterfaces("GalleRio._DXHTMLEditorEvents\0\0")]
-  public class XHTMLEditorClass : GalleRio._DXHTMLEditor, GalleRio.XHTMLEditor, GalleRio._DXHTMLEditorEvents_Event
+  public partial class XHTMLEditorClass : GalleRio._DXHTMLEditor, GalleRio.XHTMLEditor, GalleRio._DXHTMLEditorEvents_Event
     {
     /// <summary>
     /// Each DispId must match the number the control publishes for that member; calls are
