@@ -4,6 +4,7 @@ set -u
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 XUNIT="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 TESTS="003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
 for p in $TESTS; do
   dotnet build "$p" -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
