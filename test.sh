@@ -1,18 +1,31 @@
 #!/usr/bin/env bash
-# Builds every part and runs all tests under Mono; prints "N passed, N failed".
+# Builds every part and runs all tests under Mono against the SQL Server stand-in, which it starts
+# on 127.0.0.1,14330 with a fresh Pelviria catalog from 001_RenreTo/sql/Pelviria.sql.
+# Prints "N passed, N failed" last.
 set -u
 cd "$(dirname "$0")"
+ROOT="$PWD"
 export MONO_IOMAP=all
 XUNIT="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
-TESTS="003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
-for p in $TESTS; do
-  dotnet build "$p" -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
-done
+TESTS="001_RenreTo/tests/RenreTo.Tests.vbproj 003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
+fail_build() { echo "build failed: $1"; echo "0 passed, 1 failed"; exit 1; }
+dotnet build stubs/SqlServer/SqlServer.csproj -nologo -v q || fail_build stubs/SqlServer
+dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || fail_build 002_PelviriaRestorer
+for p in $TESTS; do dotnet build "$p" -nologo -v q || fail_build "$p"; done
+
+rm -rf run/test && mkdir -p run/test/registry
+export MONO_REGISTRY_PATH="$ROOT/run/test/registry"
+dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --port 14330 --data run/test/sql \
+  --script Pelviria=001_RenreTo/sql/Pelviria.sql > run/test/sqlserver.log 2>&1 &
+SERVER=$!
+trap 'kill $SERVER 2>/dev/null' EXIT
+for i in $(seq 1 60); do grep -q listening run/test/sqlserver.log && break; sleep 0.5; done
+grep -q listening run/test/sqlserver.log || { cat run/test/sqlserver.log; fail_build "SQL Server stand-in"; }
+
 passed=0; failed=0
 for p in $TESTS; do
-  dll="$(dirname "$p")/bin/Debug/net48/$(basename "$p" .csproj).dll"
-  out="$(xvfb-run -a mono "$XUNIT" "$dll" 2>&1)"; echo "$out"
+  name="$(basename "$p")"; name="${name%.*}"
+  out="$(xvfb-run -a mono "$XUNIT" "$(dirname "$p")/bin/Debug/net48/$name.dll" 2>&1)"; echo "$out"
   line="$(echo "$out" | grep -E 'Total: [0-9]+' | tail -1)"
   [ -z "$line" ] && { failed=$((failed+1)); continue; }
   t=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); e=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')

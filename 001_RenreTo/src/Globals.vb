@@ -6,7 +6,7 @@ Public Class Globals
     Public Shared Function GetConnString() As String
 
         Dim createdNew As Boolean = True
-        Dim myMutex As System.Threading.Mutex = New Mutex(True, "PelviriaDemoMutex" & Process.GetCurrentProcess.Id, createdNew)
+        Dim myMutex As System.Threading.Mutex = New Mutex(False, "PelviriaDemoMutex" & Process.GetCurrentProcess.Id, createdNew)
         ' The handle is closed at once; the mutex serves only as a flag.
         myMutex.SafeWaitHandle.Close()
 
