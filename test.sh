@@ -7,7 +7,7 @@ cd "$(dirname "$0")"
 ROOT="$PWD"
 export MONO_IOMAP=all
 XUNIT="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-TESTS="001_RenreTo/tests/RenreTo.Tests.vbproj 003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
+TESTS="001_RenreTo/tests/RenreTo.Tests.vbproj 002_PelviriaRestorer/tests/PelviriaRestorer.Tests.vbproj 003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
 fail_build() { echo "build failed: $1"; echo "0 passed, 1 failed"; exit 1; }
 dotnet build stubs/SqlServer/SqlServer.csproj -nologo -v q || fail_build stubs/SqlServer
 dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || fail_build 002_PelviriaRestorer
