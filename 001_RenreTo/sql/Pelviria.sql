@@ -147,6 +147,399 @@ CREATE PROCEDURE dbo.GetVatRatesFormatted AS
     FROM TaxRates ORDER BY TaxCode;
 GO
 
+-- ===================== Customers =====================
+CREATE TABLE CUSTOMERS (
+    CustomerId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    CustomerNo int NULL,
+    CUSTOMER_NAME nvarchar(50) NULL,
+    ADDRESS_1 nvarchar(50) NULL,
+    ADDRESS_2 nvarchar(50) NULL,
+    ADDRESS_3 nvarchar(50) NULL,
+    Town nvarchar(50) NULL,
+    County nvarchar(50) NULL,
+    POST_CODE nvarchar(50) NULL,
+    Country nvarchar(50) NULL,
+    TEL_NO nvarchar(50) NULL,
+    FAX_NO nvarchar(50) NULL,
+    CONTACT_NAME nvarchar(50) NULL,
+    CONTACT_TEL nvarchar(50) NULL,
+    CONTACT_FAX nvarchar(50) NULL,
+    CONTACT_EMAIL nvarchar(50) NULL,
+    WEB_ADDRESS nvarchar(50) NULL,
+    Notes ntext NULL,
+    EMAIL_NEWS bit NULL,
+    PAYMENT_TERMS nvarchar(50) NULL,
+    Title nvarchar(50) NULL,
+    FIRST_NAME nvarchar(50) NULL,
+    Surname nvarchar(50) NULL,
+    JOB_TITLE nvarchar(50) NULL,
+    Department nvarchar(50) NULL,
+    Company nvarchar(50) NULL,
+    TEL_NO2 nvarchar(50) NULL,
+    TEL_NO3 nvarchar(50) NULL,
+    DelAddress1 nvarchar(50) NULL,
+    DelAddress2 nvarchar(50) NULL,
+    DelAddress3 nvarchar(50) NULL,
+    DelTown nvarchar(50) NULL,
+    DelCounty nvarchar(50) NULL,
+    DelPostcode nvarchar(50) NULL,
+    DelTitle nvarchar(50) NULL,
+    DelFirstname nvarchar(50) NULL,
+    DelSurname nvarchar(50) NULL,
+    DelJobTitle nvarchar(50) NULL,
+    DelDepartment nvarchar(50) NULL,
+    DelCompany nvarchar(50) NULL,
+    DelTelephone nvarchar(50) NULL,
+    DelEmail nvarchar(50) NULL,
+    HISTORY ntext NULL,
+    Active bit NOT NULL DEFAULT 1
+);
+GO
+CREATE PROCEDURE dbo.GetCustomerById @CustomerId int AS
+    SELECT CustomerId, CustomerNo, CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title, FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown, DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone, DelEmail, HISTORY, Active FROM CUSTOMERS WHERE CustomerId = @CustomerId;
+GO
+CREATE PROCEDURE dbo.GetCustomerDetailsByCustomerNo @CustomerNo int AS
+    SELECT CustomerId, CustomerNo, CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title, FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown, DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone, DelEmail, HISTORY, Active FROM CUSTOMERS WHERE CustomerNo = @CustomerNo;
+GO
+-- The new customer's number is its id; the row is read back so that the caller's row gets both.
+CREATE PROCEDURE dbo.InsertCustomerDetails
+    @CustomerName nvarchar(50),
+    @Address1 nvarchar(50),
+    @Address2 nvarchar(50),
+    @Address3 nvarchar(50),
+    @Town nvarchar(50),
+    @County nvarchar(50),
+    @Postcode nvarchar(50),
+    @Country nvarchar(50),
+    @Telephone1 nvarchar(50),
+    @Fax nvarchar(50),
+    @ContactName nvarchar(50),
+    @Telephone2 nvarchar(50),
+    @ContactFax nvarchar(50),
+    @Email nvarchar(50),
+    @Web nvarchar(50),
+    @Notes ntext,
+    @EmailNews bit,
+    @PaymentTerms nvarchar(50),
+    @Title nvarchar(50),
+    @Firstname nvarchar(50),
+    @Surname nvarchar(50),
+    @JobTitle nvarchar(50),
+    @Department nvarchar(50),
+    @Company nvarchar(50),
+    @Telephone3 nvarchar(50),
+    @Telephone4 nvarchar(50),
+    @DelAddress1 nvarchar(50),
+    @DelAddress2 nvarchar(50),
+    @DelAddress3 nvarchar(50),
+    @DelTown nvarchar(50),
+    @DelCounty nvarchar(50),
+    @DelPostcode nvarchar(50),
+    @DelTitle nvarchar(50),
+    @DelFirstname nvarchar(50),
+    @DelSurname nvarchar(50),
+    @DelJobTitle nvarchar(50),
+    @DelDepartment nvarchar(50),
+    @DelCompany nvarchar(50),
+    @DelTelephone nvarchar(50),
+    @DelEmail nvarchar(50)
+AS
+BEGIN
+    INSERT INTO CUSTOMERS (CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title, FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown, DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone, DelEmail, Active)
+    VALUES (@CustomerName, @Address1, @Address2, @Address3, @Town, @County, @Postcode, @Country, @Telephone1, @Fax, @ContactName, @Telephone2, @ContactFax, @Email, @Web, @Notes, @EmailNews, @PaymentTerms, @Title, @Firstname, @Surname, @JobTitle, @Department, @Company, @Telephone3, @Telephone4, @DelAddress1, @DelAddress2, @DelAddress3, @DelTown, @DelCounty, @DelPostcode, @DelTitle, @DelFirstname, @DelSurname, @DelJobTitle, @DelDepartment, @DelCompany, @DelTelephone, @DelEmail, 1);
+    UPDATE CUSTOMERS SET CustomerNo = CustomerId WHERE CustomerId = SCOPE_IDENTITY();
+    SELECT CustomerId, CustomerNo, CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title, FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown, DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone, DelEmail, HISTORY, Active FROM CUSTOMERS WHERE CustomerId = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.UpdateCustomerDetails
+    @CustomerId int,
+    @CustomerName nvarchar(50),
+    @Address1 nvarchar(50),
+    @Address2 nvarchar(50),
+    @Address3 nvarchar(50),
+    @Town nvarchar(50),
+    @County nvarchar(50),
+    @Postcode nvarchar(50),
+    @Country nvarchar(50),
+    @Telephone1 nvarchar(50),
+    @Fax nvarchar(50),
+    @ContactName nvarchar(50),
+    @Telephone2 nvarchar(50),
+    @ContactFax nvarchar(50),
+    @Email nvarchar(50),
+    @Web nvarchar(50),
+    @Notes ntext,
+    @EmailNews bit,
+    @PaymentTerms nvarchar(50),
+    @Title nvarchar(50),
+    @Firstname nvarchar(50),
+    @Surname nvarchar(50),
+    @JobTitle nvarchar(50),
+    @Department nvarchar(50),
+    @Company nvarchar(50),
+    @Telephone3 nvarchar(50),
+    @Telephone4 nvarchar(50),
+    @DelAddress1 nvarchar(50),
+    @DelAddress2 nvarchar(50),
+    @DelAddress3 nvarchar(50),
+    @DelTown nvarchar(50),
+    @DelCounty nvarchar(50),
+    @DelPostcode nvarchar(50),
+    @DelTitle nvarchar(50),
+    @DelFirstname nvarchar(50),
+    @DelSurname nvarchar(50),
+    @DelJobTitle nvarchar(50),
+    @DelDepartment nvarchar(50),
+    @DelCompany nvarchar(50),
+    @DelTelephone nvarchar(50),
+    @DelEmail nvarchar(50)
+AS
+    UPDATE CUSTOMERS SET CUSTOMER_NAME = @CustomerName,
+        ADDRESS_1 = @Address1,
+        ADDRESS_2 = @Address2,
+        ADDRESS_3 = @Address3,
+        Town = @Town,
+        County = @County,
+        POST_CODE = @Postcode,
+        Country = @Country,
+        TEL_NO = @Telephone1,
+        FAX_NO = @Fax,
+        CONTACT_NAME = @ContactName,
+        CONTACT_TEL = @Telephone2,
+        CONTACT_FAX = @ContactFax,
+        CONTACT_EMAIL = @Email,
+        WEB_ADDRESS = @Web,
+        Notes = @Notes,
+        EMAIL_NEWS = @EmailNews,
+        PAYMENT_TERMS = @PaymentTerms,
+        Title = @Title,
+        FIRST_NAME = @Firstname,
+        Surname = @Surname,
+        JOB_TITLE = @JobTitle,
+        Department = @Department,
+        Company = @Company,
+        TEL_NO2 = @Telephone3,
+        TEL_NO3 = @Telephone4,
+        DelAddress1 = @DelAddress1,
+        DelAddress2 = @DelAddress2,
+        DelAddress3 = @DelAddress3,
+        DelTown = @DelTown,
+        DelCounty = @DelCounty,
+        DelPostcode = @DelPostcode,
+        DelTitle = @DelTitle,
+        DelFirstname = @DelFirstname,
+        DelSurname = @DelSurname,
+        DelJobTitle = @DelJobTitle,
+        DelDepartment = @DelDepartment,
+        DelCompany = @DelCompany,
+        DelTelephone = @DelTelephone,
+        DelEmail = @DelEmail
+    WHERE CustomerId = @CustomerId;
+GO
+CREATE PROCEDURE dbo.DeleteCustomer @CustomerId int AS
+    DELETE FROM CUSTOMERS WHERE CustomerId = @CustomerId;
+GO
+CREATE PROCEDURE dbo.GetLatestCustomerId AS
+    SELECT MAX(CustomerId) FROM CUSTOMERS;
+GO
+CREATE PROCEDURE dbo.GetCustomersBrief @SearchTerm varchar(20) AS
+    SELECT LTRIM(CONCAT(FIRST_NAME, ' ', Surname)) AS FullName, ADDRESS_1 AS Address, POST_CODE AS Postcode,
+        Company AS CompanyName, CustomerId
+    FROM CUSTOMERS
+    WHERE FIRST_NAME LIKE CONCAT('%', @SearchTerm, '%') OR Surname LIKE CONCAT('%', @SearchTerm, '%')
+        OR Company LIKE CONCAT('%', @SearchTerm, '%') OR POST_CODE LIKE CONCAT('%', @SearchTerm, '%')
+    ORDER BY Surname, FIRST_NAME;
+GO
+-- The rows StartIndex to EndIndex (from 1) of the customers matching SearchString, sorted on the list
+-- view's column SortColumn (0 customer number, 1 town, 2 county, 3 post code, 4 telephone, 5 first
+-- name, 6 surname, 7 company, 8 e-mail, 9 contact telephone); SortDirection 2 (SortOrder.Descending)
+-- sorts downwards.
+CREATE PROCEDURE dbo.GetCustomerByVirtualListviewIndex @StartIndex int, @EndIndex int, @SearchString nvarchar(50), @SortColumn int, @SortDirection int AS
+    SELECT CustomerId, CustomerNo, TOWN, COUNTY, POST_CODE, TEL_NO, FIRST_NAME, SURNAME, COMPANY, Contact_Email, CONTACT_TEL
+    FROM (SELECT CustomerId, CustomerNo, Town AS TOWN, County AS COUNTY, POST_CODE, TEL_NO, FIRST_NAME,
+            Surname AS SURNAME, Company AS COMPANY, CONTACT_EMAIL AS Contact_Email, CONTACT_TEL,
+            ROW_NUMBER() OVER (ORDER BY
+                CASE WHEN @SortDirection <> 2 THEN CASE @SortColumn WHEN 1 THEN Town WHEN 2 THEN County WHEN 3 THEN POST_CODE WHEN 4 THEN TEL_NO WHEN 5 THEN FIRST_NAME WHEN 6 THEN Surname WHEN 7 THEN Company WHEN 8 THEN CONTACT_EMAIL WHEN 9 THEN CONTACT_TEL END END ASC,
+                CASE WHEN @SortDirection = 2 THEN CASE @SortColumn WHEN 1 THEN Town WHEN 2 THEN County WHEN 3 THEN POST_CODE WHEN 4 THEN TEL_NO WHEN 5 THEN FIRST_NAME WHEN 6 THEN Surname WHEN 7 THEN Company WHEN 8 THEN CONTACT_EMAIL WHEN 9 THEN CONTACT_TEL END END DESC,
+                CASE WHEN @SortDirection <> 2 THEN CustomerNo END ASC,
+                CASE WHEN @SortDirection = 2 THEN CustomerNo END DESC) AS RowNo
+        FROM CUSTOMERS
+        WHERE (@SearchString IS NULL OR @SearchString = ''
+        OR FIRST_NAME LIKE CONCAT('%', @SearchString, '%') OR Surname LIKE CONCAT('%', @SearchString, '%')
+        OR Company LIKE CONCAT('%', @SearchString, '%') OR POST_CODE LIKE CONCAT('%', @SearchString, '%')
+        OR Town LIKE CONCAT('%', @SearchString, '%') OR TEL_NO LIKE CONCAT('%', @SearchString, '%'))) AS Window
+    WHERE RowNo BETWEEN @StartIndex AND @EndIndex
+    ORDER BY RowNo;
+GO
+CREATE PROCEDURE dbo.GetCustomerVirtualListviewItemCount @StartIndex int, @EndIndex int, @SearchString nvarchar(50), @SortColumn int, @SortDirection int AS
+    SELECT COUNT(*) FROM CUSTOMERS
+    WHERE (@SearchString IS NULL OR @SearchString = ''
+        OR FIRST_NAME LIKE CONCAT('%', @SearchString, '%') OR Surname LIKE CONCAT('%', @SearchString, '%')
+        OR Company LIKE CONCAT('%', @SearchString, '%') OR POST_CODE LIKE CONCAT('%', @SearchString, '%')
+        OR Town LIKE CONCAT('%', @SearchString, '%') OR TEL_NO LIKE CONCAT('%', @SearchString, '%'));
+GO
+
+-- ===================== Suppliers =====================
+CREATE TABLE VENDORS (
+    VENDOR_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    VENDOR_NAME nvarchar(50) NULL,
+    ADDRESS_1 nvarchar(50) NULL,
+    ADDRESS_2 nvarchar(50) NULL,
+    ADDRESS_3 nvarchar(50) NULL,
+    TOWN nvarchar(50) NULL,
+    COUNTY nvarchar(50) NULL,
+    POST_CODE nvarchar(10) NULL,
+    COUNTRY nvarchar(50) NULL,
+    TEL_NO nvarchar(20) NULL,
+    FAX_NO nvarchar(20) NULL,
+    CONTACT_NAME nvarchar(50) NULL,
+    CONTACT_TEL nvarchar(20) NULL,
+    CONTACT_FAX nvarchar(20) NULL,
+    CONTACT_EMAIL nvarchar(50) NULL,
+    WEB_ADDRESS nvarchar(50) NULL,
+    ACCOUNT_NO nvarchar(20) NULL,
+    CREDIT_ACCOUNT bit NULL,
+    NOTES ntext NULL
+);
+GO
+CREATE PROCEDURE dbo.SelectSuppliers AS
+    SELECT VENDOR_ID, VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES FROM VENDORS ORDER BY VENDOR_NAME;
+GO
+-- A NULL search string lists every supplier.
+CREATE PROCEDURE dbo.GetSuppliersBySearchString @SearchString nvarchar(50) AS
+    SELECT VENDOR_ID, VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES FROM VENDORS
+    WHERE @SearchString IS NULL OR VENDOR_NAME LIKE CONCAT('%', @SearchString, '%') OR CONTACT_NAME LIKE CONCAT('%', @SearchString, '%')
+    ORDER BY VENDOR_NAME;
+GO
+CREATE PROCEDURE dbo.GetSupplierByNo @SupplierId int AS
+    SELECT VENDOR_ID, VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES FROM VENDORS WHERE VENDOR_ID = @SupplierId;
+GO
+CREATE PROCEDURE dbo.GetSupplierNameByNO @SupplierId int AS
+    SELECT VENDOR_NAME FROM VENDORS WHERE VENDOR_ID = @SupplierId;
+GO
+CREATE PROCEDURE dbo.InsertSuppliers
+    @VENDOR_NAME nvarchar(50),
+    @ADDRESS_1 nvarchar(50),
+    @ADDRESS_2 nvarchar(50),
+    @ADDRESS_3 nvarchar(50),
+    @TOWN nvarchar(50),
+    @COUNTY nvarchar(50),
+    @POST_CODE nvarchar(10),
+    @COUNTRY nvarchar(50),
+    @TEL_NO nvarchar(20),
+    @FAX_NO nvarchar(20),
+    @CONTACT_NAME nvarchar(50),
+    @CONTACT_TEL nvarchar(20),
+    @CONTACT_FAX nvarchar(20),
+    @CONTACT_EMAIL nvarchar(50),
+    @WEB_ADDRESS nvarchar(50),
+    @ACCOUNT_NO nvarchar(20),
+    @CREDIT_ACCOUNT bit,
+    @NOTES ntext
+AS
+BEGIN
+    INSERT INTO VENDORS (VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES)
+    VALUES (@VENDOR_NAME, @ADDRESS_1, @ADDRESS_2, @ADDRESS_3, @TOWN, @COUNTY, @POST_CODE, @COUNTRY, @TEL_NO, @FAX_NO, @CONTACT_NAME, @CONTACT_TEL, @CONTACT_FAX, @CONTACT_EMAIL, @WEB_ADDRESS, @ACCOUNT_NO, @CREDIT_ACCOUNT, @NOTES);
+    SELECT VENDOR_ID, VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES FROM VENDORS WHERE VENDOR_ID = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.UpdateSuppliers
+    @VENDOR_NAME nvarchar(50),
+    @ADDRESS_1 nvarchar(50),
+    @ADDRESS_2 nvarchar(50),
+    @ADDRESS_3 nvarchar(50),
+    @TOWN nvarchar(50),
+    @COUNTY nvarchar(50),
+    @POST_CODE nvarchar(10),
+    @COUNTRY nvarchar(50),
+    @TEL_NO nvarchar(20),
+    @FAX_NO nvarchar(20),
+    @CONTACT_NAME nvarchar(50),
+    @CONTACT_TEL nvarchar(20),
+    @CONTACT_FAX nvarchar(20),
+    @CONTACT_EMAIL nvarchar(50),
+    @WEB_ADDRESS nvarchar(50),
+    @ACCOUNT_NO nvarchar(20),
+    @CREDIT_ACCOUNT bit,
+    @NOTES ntext,
+    @Original_VENDOR_ID int,
+    @Original_ACCOUNT_NO nvarchar(20),
+    @Original_ADDRESS_1 nvarchar(50),
+    @Original_ADDRESS_2 nvarchar(50),
+    @Original_ADDRESS_3 nvarchar(50),
+    @Original_CONTACT_EMAIL nvarchar(50),
+    @Original_CONTACT_FAX nvarchar(20),
+    @Original_CONTACT_NAME nvarchar(50),
+    @Original_CONTACT_TEL nvarchar(20),
+    @Original_COUNTRY nvarchar(50),
+    @Original_COUNTY nvarchar(50),
+    @Original_CREDIT_ACCOUNT bit,
+    @Original_FAX_NO nvarchar(20),
+    @Original_NOTES ntext,
+    @Original_POST_CODE nvarchar(10),
+    @Original_TEL_NO nvarchar(20),
+    @Original_TOWN nvarchar(50),
+    @Original_WEB_ADDRESS nvarchar(50),
+    @Original_VENDOR_NAME nvarchar(50),
+    @VENDOR_ID int
+AS
+BEGIN
+    UPDATE VENDORS SET VENDOR_NAME = @VENDOR_NAME,
+        ADDRESS_1 = @ADDRESS_1,
+        ADDRESS_2 = @ADDRESS_2,
+        ADDRESS_3 = @ADDRESS_3,
+        TOWN = @TOWN,
+        COUNTY = @COUNTY,
+        POST_CODE = @POST_CODE,
+        COUNTRY = @COUNTRY,
+        TEL_NO = @TEL_NO,
+        FAX_NO = @FAX_NO,
+        CONTACT_NAME = @CONTACT_NAME,
+        CONTACT_TEL = @CONTACT_TEL,
+        CONTACT_FAX = @CONTACT_FAX,
+        CONTACT_EMAIL = @CONTACT_EMAIL,
+        WEB_ADDRESS = @WEB_ADDRESS,
+        ACCOUNT_NO = @ACCOUNT_NO,
+        CREDIT_ACCOUNT = @CREDIT_ACCOUNT,
+        NOTES = @NOTES
+    WHERE VENDOR_ID = @Original_VENDOR_ID;
+    SELECT VENDOR_ID, VENDOR_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, TOWN, COUNTY, POST_CODE, COUNTRY, TEL_NO, FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, ACCOUNT_NO, CREDIT_ACCOUNT, NOTES FROM VENDORS WHERE VENDOR_ID = @VENDOR_ID;
+END
+GO
+CREATE PROCEDURE dbo.DeleteSuppliers @Original_VENDOR_ID int AS
+    DELETE FROM VENDORS WHERE VENDOR_ID = @Original_VENDOR_ID;
+GO
+
+-- ===================== Manufacturers =====================
+CREATE TABLE MANUFACTURERS (
+    MAUN_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    MANUFACTURER_NAME nvarchar(50) NOT NULL
+);
+GO
+CREATE PROCEDURE dbo.SelectManufacturers AS
+    SELECT MAUN_ID, MANUFACTURER_NAME FROM MANUFACTURERS ORDER BY MANUFACTURER_NAME;
+GO
+CREATE PROCEDURE dbo.InsertManufacturers @MANUFACTURER_NAME nvarchar(50) AS
+BEGIN
+    INSERT INTO MANUFACTURERS (MANUFACTURER_NAME) VALUES (@MANUFACTURER_NAME);
+    SELECT MAUN_ID, MANUFACTURER_NAME FROM MANUFACTURERS WHERE MAUN_ID = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.UpdateManufacturers @MANUFACTURER_NAME nvarchar(50), @Original_MAUN_ID int,
+    @Original_MANUFACTURER_NAME nvarchar(50), @MAUN_ID int AS
+BEGIN
+    UPDATE MANUFACTURERS SET MANUFACTURER_NAME = @MANUFACTURER_NAME
+    WHERE MAUN_ID = @Original_MAUN_ID AND MANUFACTURER_NAME = @Original_MANUFACTURER_NAME;
+    SELECT MAUN_ID, MANUFACTURER_NAME FROM MANUFACTURERS WHERE MAUN_ID = @MAUN_ID;
+END
+GO
+CREATE PROCEDURE dbo.DeleteManufacturers @Original_MAUN_ID int, @Original_MANUFACTURER_NAME nvarchar(50) AS
+    DELETE FROM MANUFACTURERS WHERE MAUN_ID = @Original_MAUN_ID AND MANUFACTURER_NAME = @Original_MANUFACTURER_NAME;
+GO
+CREATE PROCEDURE dbo.GetManufacturerById @ManufacturerId int AS
+    SELECT MANUFACTURER_NAME FROM MANUFACTURERS WHERE MAUN_ID = @ManufacturerId;
+GO
+
 -- ===================== Seed rows =====================
 INSERT INTO Users (UserName, Password, Active, LastLogon, Email, ReceiveAllInternalNotes)
 VALUES ('Administrator', NULL, 1, NULL, NULL, 0);

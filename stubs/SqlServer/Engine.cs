@@ -123,6 +123,7 @@ public class Session : IDisposable
     SqliteConnection db;
     int generation;
     long rowCount;
+    string lastSql;
     static readonly string[] StatementStarts = { "BEGIN", "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "RETURN", "EXEC", "EXECUTE", "DECLARE", "IF", "PRINT", "WHILE" };
 
     public Session(Server server, string catalog) { this.server = server; this.catalog = catalog; }
@@ -173,7 +174,7 @@ public class Session : IDisposable
     SqliteCommand Command(string sql, Dictionary<string, object> vars)
     {
         var cmd = Db.CreateCommand();
-        cmd.CommandText = sql;
+        cmd.CommandText = lastSql = sql;
         foreach (Match m in Regex.Matches(sql, @"@v_\w+"))
             if (!cmd.Parameters.Contains(m.Value))
                 cmd.Parameters.AddWithValue(m.Value, vars != null && vars.TryGetValue(m.Value[3..], out var v) && v != null ? v : DBNull.Value);
@@ -204,7 +205,11 @@ public class Session : IDisposable
                 while (pos < tokens.Count) Exec(ParseStatement(tokens, ref pos), vars, resp);
             }
             catch (ReturnException) { }
-            catch (Exception e) { resp.Error(e.Message); resp.Done(0, false); return; }
+            catch (Exception e)
+            {
+                Console.Error.WriteLine($"{e.Message} in: {lastSql ?? batch}");
+                resp.Error(e.Message); resp.Done(0, false); return;
+            }
         }
     }
 
@@ -230,7 +235,11 @@ public class Session : IDisposable
                 if (ps[i].Output) resp.ReturnValue(i, ps[i], scope.GetValueOrDefault(ps[i].Name.TrimStart('@').ToLowerInvariant()));
             resp.ReturnStatus(ret);
         }
-        catch (Exception e) { resp.Error(e.Message, e.Message.StartsWith("Could not find") ? 2812 : 50000); }
+        catch (Exception e)
+        {
+            Console.Error.WriteLine($"{proc}: {e.Message} in: {lastSql}");
+            resp.Error(e.Message, e.Message.StartsWith("Could not find") ? 2812 : 50000);
+        }
         resp.ProcDone();
     }
 
