@@ -540,6 +540,282 @@ CREATE PROCEDURE dbo.GetManufacturerById @ManufacturerId int AS
     SELECT MANUFACTURER_NAME FROM MANUFACTURERS WHERE MAUN_ID = @ManufacturerId;
 GO
 
+-- ===================== Stock items, item types and lookups =====================
+CREATE TABLE ITEM_TYPES (
+    TYPE_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    TYPE nvarchar(50) NOT NULL,
+    PRIVATE bit NOT NULL DEFAULT 0
+);
+CREATE TABLE SUB_ITEM_TYPES (
+    ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    SUB_TYPE nvarchar(50) NOT NULL,
+    PARENT_TYPE_ID int NOT NULL
+);
+CREATE TABLE ITEMS (
+    StockId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    StockCode nvarchar(50) NULL,
+    DESCRIPTION nvarchar(255) NULL,
+    TYPE_ID int NULL,
+    MAUN_ID int NULL,
+    MANU_STOCK_CODE nvarchar(50) NULL,
+    COST_PRICE money NULL,
+    MARKUP real NULL,
+    COMMENTS nvarchar(255) NULL,
+    STOCK_LEVEL int NULL,
+    DISCONTINUED bit NULL,
+    MIN_STOCK_LEVEL int NULL,
+    WEB_INFO bit NOT NULL DEFAULT 0,
+    SUB_TYPE_ID int NULL,
+    PRICE_CHANGE_DATE datetime NULL,
+    VENDOR_STOCK_CODE nvarchar(50) NULL,
+    EAN_CODE nvarchar(50) NULL,
+    WEB_INFO_PIC_CHANGED bit NULL,
+    ORDER_AMOUNT int NULL,
+    ReorderWhenLow bit NOT NULL DEFAULT 0,
+    VendorId int NULL,
+    Vendor_Name nvarchar(50) NULL,
+    Retail_Margin float NULL,
+    Trade_Margin float NULL,
+    TaxId int NULL
+);
+GO
+CREATE PROCEDURE dbo.SelectItemTypes AS
+    SELECT TYPE_ID, TYPE, PRIVATE FROM ITEM_TYPES ORDER BY TYPE;
+GO
+CREATE PROCEDURE dbo.GetSubItemsByParentType @ParentTypeId int AS
+    SELECT ID, SUB_TYPE, PARENT_TYPE_ID FROM SUB_ITEM_TYPES WHERE PARENT_TYPE_ID = @ParentTypeId ORDER BY SUB_TYPE;
+GO
+CREATE PROCEDURE dbo.GetItemTypeByTypeId @TypeId int AS
+    SELECT TYPE FROM ITEM_TYPES WHERE TYPE_ID = @TypeId;
+GO
+CREATE PROCEDURE dbo.GetItemSubTypeBySubTypeId @SubTypeId int AS
+    SELECT SUB_TYPE FROM SUB_ITEM_TYPES WHERE ID = @SubTypeId;
+GO
+CREATE PROCEDURE dbo.InsertItemType @ITEM_NAME nvarchar(50) AS
+    INSERT INTO ITEM_TYPES (TYPE, PRIVATE) VALUES (@ITEM_NAME, 0);
+GO
+CREATE PROCEDURE dbo.InsertSubItemType @ITEM_NAME nvarchar(50), @PARENT_ID int AS
+    INSERT INTO SUB_ITEM_TYPES (SUB_TYPE, PARENT_TYPE_ID) VALUES (@ITEM_NAME, @PARENT_ID);
+GO
+CREATE PROCEDURE dbo.UpdateItemTypeName @ID int, @TYPE nvarchar(50) AS
+    UPDATE ITEM_TYPES SET TYPE = @TYPE WHERE TYPE_ID = @ID;
+GO
+CREATE PROCEDURE dbo.UpdateSubItemTypeName @SUB_ID int, @SUB_TYPE nvarchar(50) AS
+    UPDATE SUB_ITEM_TYPES SET SUB_TYPE = @SUB_TYPE WHERE ID = @SUB_ID;
+GO
+-- A type goes with its sub types.
+CREATE PROCEDURE dbo.DeleteItemType @ID int AS
+BEGIN
+    DELETE FROM SUB_ITEM_TYPES WHERE PARENT_TYPE_ID = @ID;
+    DELETE FROM ITEM_TYPES WHERE TYPE_ID = @ID;
+END
+GO
+CREATE PROCEDURE dbo.DeleteSubItemType @ID int AS
+    DELETE FROM SUB_ITEM_TYPES WHERE ID = @ID;
+GO
+CREATE PROCEDURE dbo.GetVebdorsLookup AS
+    SELECT VENDOR_ID, VENDOR_NAME FROM VENDORS ORDER BY VENDOR_NAME;
+GO
+CREATE PROCEDURE dbo.GetItemDetailsBySKU @SKU int AS
+    SELECT StockId, StockCode, DESCRIPTION, TYPE_ID, MAUN_ID, MANU_STOCK_CODE, COST_PRICE, MARKUP, COMMENTS, STOCK_LEVEL,
+        DISCONTINUED, MIN_STOCK_LEVEL, WEB_INFO, SUB_TYPE_ID, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, EAN_CODE,
+        WEB_INFO_PIC_CHANGED, ORDER_AMOUNT, ReorderWhenLow, VendorId, Vendor_Name, Retail_Margin, Trade_Margin, TaxId
+    FROM ITEMS WHERE StockId = @SKU;
+GO
+-- Called by the Stock component (with @STOCK_CODE and @MARKUP) and by the dsItem adapter (with
+-- @StockCode, the margins and @TaxId); what a caller does not send stays at its default. The new
+-- item's id is the result.
+CREATE PROCEDURE dbo.InsertStockItem
+    @STOCK_CODE int = NULL, @StockCode nvarchar(50) = NULL, @DESCRIPTION nvarchar(255), @TYPE_ID int, @MAUN_ID int,
+    @MANU_STOCK_CODE nvarchar(50), @COST_PRICE money, @MARKUP real = NULL, @VendorId int, @COMMENTS nvarchar(255),
+    @STOCK_LEVEL int, @DISCONTINUED bit, @MIN_STOCK_LEVEL int, @WEB_INFO bit, @SUB_TYPE_ID int,
+    @PRICE_CHANGE_DATE datetime, @VENDOR_STOCK_CODE nvarchar(50), @EAN_CODE nvarchar(50), @WEB_INFO_PIC_CHANGED bit,
+    @ORDER_AMOUNT int, @ReorderWhenLow bit, @Retail_Margin float = NULL, @Trade_Margin float = NULL, @TaxId int = NULL
+AS
+BEGIN
+    INSERT INTO ITEMS (StockCode, DESCRIPTION, TYPE_ID, MAUN_ID, MANU_STOCK_CODE, COST_PRICE, MARKUP, COMMENTS, STOCK_LEVEL,
+        DISCONTINUED, MIN_STOCK_LEVEL, WEB_INFO, SUB_TYPE_ID, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, EAN_CODE,
+        WEB_INFO_PIC_CHANGED, ORDER_AMOUNT, ReorderWhenLow, VendorId, Vendor_Name, Retail_Margin, Trade_Margin, TaxId)
+    VALUES (@StockCode, @DESCRIPTION, @TYPE_ID, @MAUN_ID, @MANU_STOCK_CODE, @COST_PRICE, @MARKUP, @COMMENTS, @STOCK_LEVEL,
+        @DISCONTINUED, @MIN_STOCK_LEVEL, ISNULL(@WEB_INFO, 0), @SUB_TYPE_ID, @PRICE_CHANGE_DATE, @VENDOR_STOCK_CODE, @EAN_CODE,
+        @WEB_INFO_PIC_CHANGED, @ORDER_AMOUNT, ISNULL(@ReorderWhenLow, 0), @VendorId,
+        (SELECT VENDOR_NAME FROM VENDORS WHERE VENDOR_ID = @VendorId), @Retail_Margin, @Trade_Margin, @TaxId);
+    SELECT CAST(SCOPE_IDENTITY() AS int);
+END
+GO
+CREATE PROCEDURE dbo.UpdateItem
+    @StockId int, @StockCode nvarchar(50) = NULL, @DESCRIPTION nvarchar(255), @TYPE_ID int, @MAUN_ID int,
+    @MANU_STOCK_CODE nvarchar(50), @COST_PRICE money, @MARKUP real = NULL, @VendorId int, @COMMENTS nvarchar(255),
+    @STOCK_LEVEL int, @DISCONTINUED bit, @MIN_STOCK_LEVEL int, @WEB_INFO bit, @SUB_TYPE_ID int,
+    @PRICE_CHANGE_DATE datetime, @VENDOR_STOCK_CODE nvarchar(50), @EAN_CODE nvarchar(50), @WEB_INFO_PIC_CHANGED bit,
+    @ORDER_AMOUNT int, @ReorderWhenLow bit, @Retail_Margin float = NULL, @Trade_Margin float = NULL, @TaxId int = NULL
+AS
+    UPDATE ITEMS SET StockCode = ISNULL(@StockCode, StockCode), DESCRIPTION = @DESCRIPTION, TYPE_ID = @TYPE_ID,
+        MAUN_ID = @MAUN_ID, MANU_STOCK_CODE = @MANU_STOCK_CODE, COST_PRICE = @COST_PRICE, MARKUP = ISNULL(@MARKUP, MARKUP),
+        COMMENTS = @COMMENTS, STOCK_LEVEL = @STOCK_LEVEL, DISCONTINUED = @DISCONTINUED, MIN_STOCK_LEVEL = @MIN_STOCK_LEVEL,
+        WEB_INFO = ISNULL(@WEB_INFO, 0), SUB_TYPE_ID = @SUB_TYPE_ID, PRICE_CHANGE_DATE = @PRICE_CHANGE_DATE,
+        VENDOR_STOCK_CODE = @VENDOR_STOCK_CODE, EAN_CODE = @EAN_CODE, WEB_INFO_PIC_CHANGED = @WEB_INFO_PIC_CHANGED,
+        ORDER_AMOUNT = @ORDER_AMOUNT, ReorderWhenLow = ISNULL(@ReorderWhenLow, 0), VendorId = @VendorId,
+        Vendor_Name = (SELECT VENDOR_NAME FROM VENDORS WHERE VENDOR_ID = @VendorId),
+        Retail_Margin = ISNULL(@Retail_Margin, Retail_Margin), Trade_Margin = ISNULL(@Trade_Margin, Trade_Margin),
+        TaxId = ISNULL(@TaxId, TaxId)
+    WHERE StockId = @StockId;
+GO
+CREATE PROCEDURE dbo.StockItemExists @SKU nvarchar(50) AS
+    SELECT CASE WHEN EXISTS (SELECT StockId FROM ITEMS WHERE StockId = @SKU) THEN 1 ELSE 0 END;
+GO
+CREATE PROCEDURE dbo.GetSKUFromEAN @EAN nvarchar(50) AS
+    SELECT StockId FROM ITEMS WHERE EAN_CODE = @EAN;
+GO
+CREATE PROCEDURE dbo.UpdateItemPrice @SKU int, @Price money AS
+    UPDATE ITEMS SET COST_PRICE = @Price, PRICE_CHANGE_DATE = GETDATE() WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.UpdateStockDifference @SKU int, @StockDifference int AS
+    UPDATE ITEMS SET STOCK_LEVEL = ISNULL(STOCK_LEVEL, 0) + @StockDifference WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.UpdateStockLevel @SKU int, @StockLevel int AS
+    UPDATE ITEMS SET STOCK_LEVEL = @StockLevel WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.GetStockLevelBySku @SKU int AS
+    SELECT STOCK_LEVEL FROM ITEMS WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.GetStockBuyPrice @SKU int AS
+    SELECT COST_PRICE FROM ITEMS WHERE StockId = @SKU;
+GO
+-- The retail price ex VAT: cost divided by (100 - retail margin) times 100.
+CREATE PROCEDURE dbo.GetStockSellPrice @SKU int AS
+    SELECT ROUND(COST_PRICE / (100 - ISNULL(Retail_Margin, 0)) * 100, 2) FROM ITEMS WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.GetStockDiscontinued @SKU int AS
+    SELECT DISCONTINUED FROM ITEMS WHERE StockId = @SKU;
+GO
+CREATE PROCEDURE dbo.GetItemCount AS
+    SELECT COUNT(*) FROM ITEMS;
+GO
+CREATE PROCEDURE dbo.GetItemTypesCount AS
+    SELECT COUNT(*) FROM ITEM_TYPES;
+GO
+CREATE PROCEDURE dbo.GetManufacturerCount AS
+    SELECT COUNT(*) FROM MANUFACTURERS;
+GO
+CREATE PROCEDURE dbo.GetProductSubcategoryCount AS
+    SELECT COUNT(*) FROM SUB_ITEM_TYPES;
+GO
+CREATE PROCEDURE dbo.GetSupplierCount AS
+    SELECT COUNT(*) FROM VENDORS;
+GO
+CREATE PROCEDURE dbo.GetProductBrief @SearchTerm varchar(20) AS
+    SELECT i.StockId, i.DESCRIPTION,
+        ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100 * (100 + ISNULL(t.TaxRate, 0)) / 100, 2) AS IncVatPrice
+    FROM ITEMS i LEFT JOIN TaxRates t ON t.TaxId = i.TaxId
+    WHERE i.DESCRIPTION LIKE CONCAT('%', @SearchTerm, '%') OR i.StockCode = @SearchTerm OR i.EAN_CODE = @SearchTerm
+    ORDER BY i.DESCRIPTION;
+GO
+-- The stock list of a type and sub type (their ids; NULL or empty for any), discontinued items only
+-- when @ViewDiscontinued is '1'.
+CREATE PROCEDURE dbo.GetStockItemsByType @ItemType nvarchar(10), @SubItemType nvarchar(10), @ViewDiscontinued varchar(1) AS
+    SELECT i.StockId AS STOCK_CODE, m.MANUFACTURER_NAME, s.SUB_TYPE, i.DESCRIPTION, i.Vendor_Name AS VENDOR_NAME,
+        ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100, 2) AS RetailPrice,
+        ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100 * (100 + ISNULL(t.TaxRate, 0)) / 100, 2) AS RetailIncVATPrice,
+        i.STOCK_LEVEL, i.WEB_INFO, i.PRICE_CHANGE_DATE, i.MIN_STOCK_LEVEL, i.DISCONTINUED
+    FROM ITEMS i LEFT JOIN MANUFACTURERS m ON m.MAUN_ID = i.MAUN_ID
+        LEFT JOIN SUB_ITEM_TYPES s ON s.ID = i.SUB_TYPE_ID LEFT JOIN TaxRates t ON t.TaxId = i.TaxId
+    WHERE (ISNULL(@ItemType, '') = '' OR i.TYPE_ID = @ItemType)
+        AND (ISNULL(@SubItemType, '') = '' OR i.SUB_TYPE_ID = @SubItemType)
+        AND (@ViewDiscontinued = '1' OR ISNULL(i.DISCONTINUED, 0) = 0)
+    ORDER BY i.DESCRIPTION;
+GO
+CREATE PROCEDURE dbo.GetStockItemsByKeyword @keyword nvarchar(50), @ItemType nvarchar(10), @SubItemType nvarchar(10), @ViewDiscontinued varchar(1) AS
+    SELECT i.StockId AS STOCK_CODE, m.MANUFACTURER_NAME, s.SUB_TYPE, i.DESCRIPTION, i.Vendor_Name AS VENDOR_NAME,
+        ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100, 2) AS RetailPrice,
+        ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100 * (100 + ISNULL(t.TaxRate, 0)) / 100, 2) AS RetailIncVATPrice,
+        i.STOCK_LEVEL, i.WEB_INFO, i.PRICE_CHANGE_DATE, i.MIN_STOCK_LEVEL, i.DISCONTINUED
+    FROM ITEMS i LEFT JOIN MANUFACTURERS m ON m.MAUN_ID = i.MAUN_ID
+        LEFT JOIN SUB_ITEM_TYPES s ON s.ID = i.SUB_TYPE_ID LEFT JOIN TaxRates t ON t.TaxId = i.TaxId
+    WHERE (i.DESCRIPTION LIKE CONCAT('%', @keyword, '%') OR m.MANUFACTURER_NAME LIKE CONCAT('%', @keyword, '%')
+            OR i.MANU_STOCK_CODE LIKE CONCAT('%', @keyword, '%'))
+        AND (ISNULL(@ItemType, '') = '' OR i.TYPE_ID = @ItemType)
+        AND (ISNULL(@SubItemType, '') = '' OR i.SUB_TYPE_ID = @SubItemType)
+        AND (@ViewDiscontinued = '1' OR ISNULL(i.DISCONTINUED, 0) = 0)
+    ORDER BY i.DESCRIPTION;
+GO
+
+-- ===================== Price checker =====================
+CREATE PROCEDURE dbo.pcSelectItemsByVendorId @VendorId int AS
+    SELECT StockId AS STOCK_CODE, COST_PRICE, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, VendorId FROM ITEMS
+    WHERE VendorId = @VendorId ORDER BY VENDOR_STOCK_CODE;
+GO
+CREATE PROCEDURE dbo.pcInsertItemsByVendorId @COST_PRICE money, @PRICE_CHANGE_DATE datetime, @VENDOR_STOCK_CODE nvarchar(50), @VendorId int AS
+BEGIN
+    INSERT INTO ITEMS (COST_PRICE, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, VendorId, WEB_INFO, ReorderWhenLow)
+    VALUES (@COST_PRICE, @PRICE_CHANGE_DATE, @VENDOR_STOCK_CODE, @VendorId, 0, 0);
+    SELECT StockId AS STOCK_CODE, COST_PRICE, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, VendorId FROM ITEMS WHERE StockId = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.pcUpdateItemsByVendorId @COST_PRICE money, @PRICE_CHANGE_DATE datetime, @VENDOR_STOCK_CODE nvarchar(50), @VendorId int,
+    @Original_STOCK_CODE int, @Original_COST_PRICE money, @Original_PRICE_CHANGE_DATE datetime,
+    @Original_VENDOR_STOCK_CODE nvarchar(50), @Original_VendorId int, @STOCK_CODE int AS
+BEGIN
+    UPDATE ITEMS SET COST_PRICE = @COST_PRICE, PRICE_CHANGE_DATE = @PRICE_CHANGE_DATE, VENDOR_STOCK_CODE = @VENDOR_STOCK_CODE,
+        VendorId = @VendorId
+    WHERE StockId = @Original_STOCK_CODE;
+    SELECT StockId AS STOCK_CODE, COST_PRICE, PRICE_CHANGE_DATE, VENDOR_STOCK_CODE, VendorId FROM ITEMS WHERE StockId = @STOCK_CODE;
+END
+GO
+CREATE PROCEDURE dbo.pcDeleteItemsByVendorId @Original_STOCK_CODE int, @Original_COST_PRICE money, @Original_PRICE_CHANGE_DATE datetime,
+    @Original_VENDOR_STOCK_CODE nvarchar(50), @Original_VendorId int AS
+    DELETE FROM ITEMS WHERE StockId = @Original_STOCK_CODE;
+GO
+
+-- ===================== Tax rates =====================
+CREATE PROCEDURE dbo.GetTaxRates AS
+    SELECT TaxId, TaxCode, TaxRate, TaxDescription FROM TaxRates ORDER BY TaxCode;
+GO
+CREATE PROCEDURE dbo.GetTaxRate @TaxId int AS
+    SELECT TaxRate FROM TaxRates WHERE TaxId = @TaxId;
+GO
+CREATE PROCEDURE dbo.GetTaxRateByTaxCode @TaxCode nvarchar(10) AS
+    SELECT TaxRate FROM TaxRates WHERE TaxCode = @TaxCode;
+GO
+CREATE PROCEDURE dbo.GetTaxCode @TaxId int AS
+    SELECT TaxCode FROM TaxRates WHERE TaxId = @TaxId;
+GO
+CREATE PROCEDURE dbo.GetTaxIdByTaxCode @TaxCode nvarchar(10) AS
+    SELECT TaxId FROM TaxRates WHERE TaxCode = @TaxCode;
+GO
+CREATE PROCEDURE dbo.InsertTaxRate @TaxCode nvarchar(10), @TaxRate float, @TaxDescription nvarchar(50) AS
+BEGIN
+    INSERT INTO TaxRates (TaxCode, TaxRate, TaxDescription, IsDefault) VALUES (@TaxCode, @TaxRate, @TaxDescription, 0);
+    SELECT TaxId, TaxCode, TaxRate, TaxDescription FROM TaxRates WHERE TaxId = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.UpdateTaxRate @TaxId int, @TaxCode nvarchar(10), @TaxRate float, @TaxDescription nvarchar(50) AS
+    UPDATE TaxRates SET TaxCode = @TaxCode, TaxRate = @TaxRate, TaxDescription = @TaxDescription WHERE TaxId = @TaxId;
+GO
+CREATE PROCEDURE dbo.DeleteTaxRate @Original_TaxId int AS
+    DELETE FROM TaxRates WHERE TaxId = @Original_TaxId;
+GO
+-- One default rate at a time.
+CREATE PROCEDURE dbo.UpdateDefaultVATRate @TaxId int AS
+    UPDATE TaxRates SET IsDefault = CASE WHEN TaxId = @TaxId THEN 1 ELSE 0 END;
+GO
+CREATE PROCEDURE dbo.GetDefaultTaxRate AS
+    SELECT TaxRate FROM TaxRates WHERE IsDefault = 1;
+GO
+CREATE PROCEDURE dbo.GetDefaultTaxId AS
+    SELECT TaxId FROM TaxRates WHERE IsDefault = 1;
+GO
+CREATE PROCEDURE dbo.GetDefaultTaxCode AS
+    SELECT TaxCode FROM TaxRates WHERE IsDefault = 1;
+GO
+-- The number of stock items that use the rate.
+CREATE PROCEDURE dbo.IsTaxRateBeingUsed @TaxId int AS
+    SELECT COUNT(*) FROM ITEMS WHERE TaxId = @TaxId;
+GO
+CREATE PROCEDURE dbo.UpdateProductListToUseDefaultVATCode @DefaultTaxId int AS
+    UPDATE ITEMS SET TaxId = @DefaultTaxId;
+GO
+
 -- ===================== Seed rows =====================
 INSERT INTO Users (UserName, Password, Active, LastLogon, Email, ReceiveAllInternalNotes)
 VALUES ('Administrator', NULL, 1, NULL, NULL, 0);

@@ -406,7 +406,7 @@ Public Class Stock
             ' Added rows go to InsertStockItem and modified rows go to UpdateItem. No
             ' DeleteCommand is set, so Update throws if ds contains deleted rows. The insert does
             ' not send Retail_Margin, Trade_Margin or TaxId; only the update does.
-            Me.daStockItem.Update(ds)
+            Me.daStockItem.Update(ds.ITEMS)
 
         Catch ex As Exception
             Throw ex

@@ -138,6 +138,13 @@ public class Session : IDisposable
                 generation = server.Generation(catalog);
                 db = new SqliteConnection("Data Source=" + server.CatalogFile(catalog) + ";Pooling=False");
                 db.Open();
+                // CONCAT as SQL Server has it: NULL is empty, a float prints without trailing zeros.
+                db.CreateFunction("CONCAT", (object[] parts) => string.Concat(parts.Select(x => x switch
+                {
+                    null or DBNull => "",
+                    double d => d.ToString("0.######", CultureInfo.InvariantCulture),
+                    _ => Values.ToText(x),
+                })));
                 db.CreateFunction("YEAR", (string d) => d == null ? (long?)null : Values.ToDate(d).Year);
                 db.CreateFunction("MONTH", (string d) => d == null ? (long?)null : Values.ToDate(d).Month);
                 db.CreateFunction("DAY", (string d) => d == null ? (long?)null : Values.ToDate(d).Day);
