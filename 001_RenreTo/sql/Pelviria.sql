@@ -8,9 +8,13 @@ CREATE TABLE Config (
     Description nvarchar(255) NULL,
     Value nvarchar(1000) NULL
 );
+CREATE TABLE ListViews (
+    ListViewId int NOT NULL PRIMARY KEY,
+    ListViewName nvarchar(50) NOT NULL
+);
 CREATE TABLE ListViewColumns (
     ListViewColumnId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    ListViewName nvarchar(50) NOT NULL,
+    ListViewId int NOT NULL,
     Text nvarchar(50) NULL,
     Width int NULL,
     Name nvarchar(50) NULL,
@@ -32,8 +36,9 @@ CREATE PROCEDURE dbo.UpdateConfigValue @Mnemonic nvarchar(100), @Value nvarchar(
     UPDATE Config SET Value = @Value WHERE Mnemonic = @Mnemonic;
 GO
 CREATE PROCEDURE dbo.GetListViewColumns @ListViewName nvarchar(50) AS
-    SELECT Text, Width, Name, DataTypeName, TextAlignType, Visible FROM ListViewColumns
-    WHERE ListViewName = @ListViewName ORDER BY ListViewColumnId;
+    SELECT c.Text, c.Width, c.Name, c.DataTypeName, c.TextAlignType, c.Visible
+    FROM ListViewColumns c INNER JOIN ListViews v ON v.ListViewId = c.ListViewId
+    WHERE v.ListViewName = @ListViewName ORDER BY c.ListViewColumnId;
 GO
 
 -- ===================== Security, users and permissions =====================
@@ -346,8 +351,8 @@ CREATE PROCEDURE dbo.GetCustomersBrief @SearchTerm varchar(20) AS
     SELECT LTRIM(CONCAT(FIRST_NAME, ' ', Surname)) AS FullName, ADDRESS_1 AS Address, POST_CODE AS Postcode,
         Company AS CompanyName, CustomerId
     FROM CUSTOMERS
-    WHERE FIRST_NAME LIKE CONCAT('%', @SearchTerm, '%') OR Surname LIKE CONCAT('%', @SearchTerm, '%')
-        OR Company LIKE CONCAT('%', @SearchTerm, '%') OR POST_CODE LIKE CONCAT('%', @SearchTerm, '%')
+    WHERE Active = 1 AND (FIRST_NAME LIKE CONCAT('%', @SearchTerm, '%') OR Surname LIKE CONCAT('%', @SearchTerm, '%')
+        OR Company LIKE CONCAT('%', @SearchTerm, '%') OR POST_CODE LIKE CONCAT('%', @SearchTerm, '%'))
     ORDER BY Surname, FIRST_NAME;
 GO
 -- The rows StartIndex to EndIndex (from 1) of the customers matching SearchString, sorted on the list
@@ -364,7 +369,7 @@ CREATE PROCEDURE dbo.GetCustomerByVirtualListviewIndex @StartIndex int, @EndInde
                 CASE WHEN @SortDirection <> 2 THEN CustomerNo END ASC,
                 CASE WHEN @SortDirection = 2 THEN CustomerNo END DESC) AS RowNo
         FROM CUSTOMERS
-        WHERE (@SearchString IS NULL OR @SearchString = ''
+        WHERE Active = 1 AND (@SearchString IS NULL OR @SearchString = ''
         OR FIRST_NAME LIKE CONCAT('%', @SearchString, '%') OR Surname LIKE CONCAT('%', @SearchString, '%')
         OR Company LIKE CONCAT('%', @SearchString, '%') OR POST_CODE LIKE CONCAT('%', @SearchString, '%')
         OR Town LIKE CONCAT('%', @SearchString, '%') OR TEL_NO LIKE CONCAT('%', @SearchString, '%'))) AS Window
@@ -373,7 +378,7 @@ CREATE PROCEDURE dbo.GetCustomerByVirtualListviewIndex @StartIndex int, @EndInde
 GO
 CREATE PROCEDURE dbo.GetCustomerVirtualListviewItemCount @StartIndex int, @EndIndex int, @SearchString nvarchar(50), @SortColumn int, @SortDirection int AS
     SELECT COUNT(*) FROM CUSTOMERS
-    WHERE (@SearchString IS NULL OR @SearchString = ''
+    WHERE Active = 1 AND (@SearchString IS NULL OR @SearchString = ''
         OR FIRST_NAME LIKE CONCAT('%', @SearchString, '%') OR Surname LIKE CONCAT('%', @SearchString, '%')
         OR Company LIKE CONCAT('%', @SearchString, '%') OR POST_CODE LIKE CONCAT('%', @SearchString, '%')
         OR Town LIKE CONCAT('%', @SearchString, '%') OR TEL_NO LIKE CONCAT('%', @SearchString, '%'));
@@ -816,6 +821,356 @@ CREATE PROCEDURE dbo.UpdateProductListToUseDefaultVATCode @DefaultTaxId int AS
     UPDATE ITEMS SET TaxId = @DefaultTaxId;
 GO
 
+-- ===================== Orders =====================
+CREATE TABLE ORDER_STATUS (
+    StatusId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OrderStatus nvarchar(50) NOT NULL,
+    IsDefault bit NOT NULL DEFAULT 0
+);
+CREATE TABLE ORDER_ELEMENT_STATUS (
+    StatusId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OrderElementStatus nvarchar(50) NOT NULL
+);
+CREATE TABLE ORDER_TYPES (
+    OrderTypeId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    Description nvarchar(50) NOT NULL
+);
+CREATE TABLE ORDERS (
+    OrderNo int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    CustomerNo int NULL,
+    DatePlaced datetime NULL,
+    StatusId int NULL,
+    Paid bit NULL,
+    Invoiced bit NULL,
+    DateInvoiced datetime NULL,
+    Comments nvarchar(50) NULL,
+    DateOrdered datetime NULL,
+    DatePaid datetime NULL,
+    PrivateComments ntext NULL,
+    DueDate datetime NULL,
+    DueTime datetime NULL,
+    Duration decimal(18, 2) NULL,
+    DueDate2 datetime NULL,
+    DueTime2 datetime NULL,
+    DueDuration2 decimal(18, 2) NULL,
+    Scheduled bit NULL,
+    RaisedBy int NULL,
+    Priority int NULL,
+    Recurring bit NULL,
+    RecurrTimePeriod int NULL,
+    OrderType int NULL,
+    LastModified datetime NULL
+);
+CREATE TABLE ORDER_ELEMENTS (
+    ElementId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OrderNo int NOT NULL,
+    StockCode int NULL,
+    Quantity real NULL,
+    UnitPrice money NULL,
+    Comments ntext NULL,
+    BuyPrice money NULL,
+    ElementStatus nvarchar(50) NULL,
+    TaxRate float NULL,
+    TaxId int NULL,
+    Spare nvarchar(50) NULL
+);
+CREATE TABLE ORDER_PAYMENTS (
+    OrderPaymentsId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OrderNo int NOT NULL,
+    CashAmount money NULL,
+    CardAmount money NULL,
+    ChequeAmount money NULL,
+    OtherAmount money NULL,
+    DatePaid datetime NULL,
+    TakenBy int NULL
+);
+CREATE TABLE JobAssignments (
+    OrderNo int NOT NULL,
+    UserId int NOT NULL,
+    PRIMARY KEY (OrderNo, UserId)
+);
+GO
+-- An order's row with its status and the names of its customer (ORDERS.CustomerNo holds the id of
+-- the customer record the order was given).
+CREATE PROCEDURE dbo.GetOrder @OrderNo int AS
+    SELECT o.OrderNo, o.CustomerNo, o.DatePlaced, o.StatusId, o.Paid, CAST(c.CustomerNo AS nvarchar(10)) AS CustomerRef,
+        o.Invoiced, o.DateInvoiced, o.Comments, o.DateOrdered, o.DatePaid, s.OrderStatus, c.FIRST_NAME AS FirstName,
+        c.Surname, c.Company, o.PrivateComments, o.DueDate, o.DueTime, o.Duration, o.DueDate2, o.DueTime2, o.DueDuration2,
+        o.Scheduled, o.Priority, o.Recurring, o.RecurrTimePeriod, o.RaisedBy, o.OrderType
+    FROM ORDERS o LEFT JOIN ORDER_STATUS s ON s.StatusId = o.StatusId LEFT JOIN CUSTOMERS c ON c.CustomerId = o.CustomerNo
+    WHERE o.OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetSingleOrder @OrderNo int AS
+    EXEC dbo.GetOrder @OrderNo;
+GO
+CREATE PROCEDURE dbo.InsertOrder @CustomerNo int, @DatePlaced datetime, @StatusId int, @Paid bit, @Invoiced bit,
+    @DateInvoiced datetime, @Comments nvarchar(50), @DateOrdered datetime, @DatePaid datetime, @PrivateComments ntext,
+    @DueDate datetime, @DueTime datetime, @Duration decimal(18, 2), @DueDate2 datetime, @DueTime2 datetime,
+    @DueDuration2 decimal(18, 2), @Scheduled bit, @RaisedBy int, @Priority int, @Recurring bit, @RecurrTimePeriod int,
+    @OrderType int AS
+BEGIN
+    DECLARE @OrderNo int;
+    INSERT INTO ORDERS (CustomerNo, DatePlaced, StatusId, Paid, Invoiced, DateInvoiced, Comments, DateOrdered, DatePaid,
+        PrivateComments, DueDate, DueTime, Duration, DueDate2, DueTime2, DueDuration2, Scheduled, RaisedBy, Priority,
+        Recurring, RecurrTimePeriod, OrderType, LastModified)
+    VALUES (@CustomerNo, @DatePlaced, @StatusId, @Paid, @Invoiced, @DateInvoiced, @Comments, @DateOrdered, @DatePaid,
+        @PrivateComments, @DueDate, @DueTime, @Duration, @DueDate2, @DueTime2, @DueDuration2, @Scheduled, @RaisedBy, @Priority,
+        @Recurring, @RecurrTimePeriod, @OrderType, GETDATE());
+    SET @OrderNo = SCOPE_IDENTITY();
+    EXEC dbo.GetOrder @OrderNo;
+END
+GO
+CREATE PROCEDURE dbo.UpdateOrder @OrderNo int, @CustomerNo int, @DatePlaced datetime, @StatusId int, @Paid bit, @Invoiced bit,
+    @DateInvoiced datetime, @Comments nvarchar(50), @DateOrdered datetime, @DatePaid datetime, @PrivateComments ntext,
+    @DueDate datetime, @DueTime datetime, @Duration decimal(18, 2), @DueDate2 datetime, @DueTime2 datetime,
+    @DueDuration2 decimal(18, 2), @Scheduled bit, @RaisedBy int, @Priority int, @Recurring bit, @RecurrTimePeriod int,
+    @OrderType int AS
+BEGIN
+    UPDATE ORDERS SET CustomerNo = @CustomerNo, DatePlaced = @DatePlaced, StatusId = @StatusId, Paid = @Paid,
+        Invoiced = @Invoiced, DateInvoiced = @DateInvoiced, Comments = @Comments, DateOrdered = @DateOrdered,
+        DatePaid = @DatePaid, PrivateComments = @PrivateComments, DueDate = @DueDate, DueTime = @DueTime,
+        Duration = @Duration, DueDate2 = @DueDate2, DueTime2 = @DueTime2, DueDuration2 = @DueDuration2,
+        Scheduled = @Scheduled, RaisedBy = @RaisedBy, Priority = @Priority, Recurring = @Recurring,
+        RecurrTimePeriod = @RecurrTimePeriod, OrderType = @OrderType, LastModified = GETDATE()
+    WHERE OrderNo = @OrderNo;
+    EXEC dbo.GetOrder @OrderNo;
+END
+GO
+CREATE PROCEDURE dbo.DeleteOrder @OrderNo int AS
+BEGIN
+    DELETE FROM ORDER_ELEMENTS WHERE OrderNo = @OrderNo;
+    DELETE FROM ORDERS WHERE OrderNo = @OrderNo;
+END
+GO
+CREATE PROCEDURE dbo.GetOrderCount AS
+    SELECT COUNT(*) FROM ORDERS;
+GO
+-- @Status is a status name, @Paid and @Invoiced are 1 or 0, @YearStr a year of DatePlaced; a NULL or
+-- empty filter lets every order through.
+CREATE PROCEDURE dbo.GetOrders @SearchStr nvarchar(50), @Status nvarchar(50), @Paid nvarchar(50), @Invoiced nvarchar(50), @YearStr nvarchar(50) AS
+    SELECT o.OrderNo AS ORDER_NO, o.DatePlaced AS DATE_PLACED, c.Company, c.FIRST_NAME, c.Surname, s.OrderStatus AS ORDER_STATUS,
+        o.Comments AS COMMENTS, o.Paid AS PAID, o.Invoiced AS INVOICED, o.DueDate, o.DueTime, o.Scheduled, o.Duration,
+        o.DueDate2, o.DueTime2, o.DueDuration2, o.Priority, o.Recurring, o.RecurrTimePeriod
+    FROM ORDERS o LEFT JOIN ORDER_STATUS s ON s.StatusId = o.StatusId LEFT JOIN CUSTOMERS c ON c.CustomerId = o.CustomerNo
+    WHERE (ISNULL(@SearchStr, '') = '' OR CAST(o.OrderNo AS nvarchar(10)) = @SearchStr
+            OR c.FIRST_NAME LIKE CONCAT('%', @SearchStr, '%') OR c.Surname LIKE CONCAT('%', @SearchStr, '%')
+            OR c.Company LIKE CONCAT('%', @SearchStr, '%') OR o.Comments LIKE CONCAT('%', @SearchStr, '%'))
+        AND (ISNULL(@Status, '') = '' OR s.OrderStatus = @Status)
+        AND (ISNULL(@Paid, '') = '' OR ISNULL(o.Paid, 0) = CAST(@Paid AS int))
+        AND (ISNULL(@Invoiced, '') = '' OR ISNULL(o.Invoiced, 0) = CAST(@Invoiced AS int))
+        AND (ISNULL(@YearStr, '') = '' OR YEAR(o.DatePlaced) = CAST(@YearStr AS int))
+    ORDER BY o.OrderNo DESC;
+GO
+CREATE PROCEDURE dbo.GetOrdersBrief @SearchTerm varchar(50) AS
+    SELECT o.OrderNo AS Order_No, LTRIM(CONCAT(c.FIRST_NAME, ' ', c.Surname)) AS FullName, o.DatePlaced AS Date_Placed,
+        s.OrderStatus AS Order_Status, u.UserName AS Username, c.Company
+    FROM ORDERS o LEFT JOIN ORDER_STATUS s ON s.StatusId = o.StatusId LEFT JOIN CUSTOMERS c ON c.CustomerId = o.CustomerNo
+        LEFT JOIN Users u ON u.UserId = o.RaisedBy
+    WHERE CAST(o.OrderNo AS nvarchar(10)) = @SearchTerm OR c.FIRST_NAME LIKE CONCAT('%', @SearchTerm, '%')
+        OR c.Surname LIKE CONCAT('%', @SearchTerm, '%') OR c.Company LIKE CONCAT('%', @SearchTerm, '%')
+    ORDER BY o.OrderNo DESC;
+GO
+-- A copy of the customer's record for an order, so that the order keeps the details it was placed
+-- with; the copy keeps the customer's number and is left out of the customer lists.
+CREATE PROCEDURE dbo.CopyCustomerForOrder @CustId int AS
+BEGIN
+    INSERT INTO CUSTOMERS (CustomerNo, CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO,
+        FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title,
+        FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown,
+        DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone,
+        DelEmail, HISTORY, Active)
+    SELECT CustomerNo, CUSTOMER_NAME, ADDRESS_1, ADDRESS_2, ADDRESS_3, Town, County, POST_CODE, Country, TEL_NO,
+        FAX_NO, CONTACT_NAME, CONTACT_TEL, CONTACT_FAX, CONTACT_EMAIL, WEB_ADDRESS, Notes, EMAIL_NEWS, PAYMENT_TERMS, Title,
+        FIRST_NAME, Surname, JOB_TITLE, Department, Company, TEL_NO2, TEL_NO3, DelAddress1, DelAddress2, DelAddress3, DelTown,
+        DelCounty, DelPostcode, DelTitle, DelFirstname, DelSurname, DelJobTitle, DelDepartment, DelCompany, DelTelephone,
+        DelEmail, HISTORY, 0
+    FROM CUSTOMERS WHERE CustomerId = @CustId;
+    SELECT CAST(SCOPE_IDENTITY() AS int);
+END
+GO
+CREATE PROCEDURE dbo.UpdateDueDateByOrderNo @OrderNo int, @DueDate datetime AS
+    UPDATE ORDERS SET DueDate = @DueDate WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.UpdateDueDate2ByOrderNo @OrderNo int, @DueDate2 datetime AS
+    UPDATE ORDERS SET DueDate2 = @DueDate2 WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.UpdateOrderStatus @OrderNo int, @StatusId int AS
+    UPDATE ORDERS SET StatusId = @StatusId WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.UpdateOrderLastModified @OrderNo int AS
+    UPDATE ORDERS SET LastModified = GETDATE() WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderLastModified @OrderNo int AS
+    SELECT LastModified FROM ORDERS WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderPrivateComments @OrderNo int AS
+    SELECT PrivateComments FROM ORDERS WHERE OrderNo = @OrderNo;
+GO
+
+-- ===================== Order lines and totals =====================
+CREATE PROCEDURE dbo.GetOrderElementsByOrderNo @OrderNo int AS
+    SELECT e.ElementId, e.StockCode, e.Quantity, e.OrderNo, e.UnitPrice, e.Comments, e.BuyPrice, e.ElementStatus,
+        i.DESCRIPTION AS ElementDescription, m.MANUFACTURER_NAME AS Manufacturer, e.Spare, i.STOCK_LEVEL AS StockLevel,
+        e.TaxRate, e.TaxId, t.TaxCode
+    FROM ORDER_ELEMENTS e LEFT JOIN ITEMS i ON i.StockId = e.StockCode LEFT JOIN MANUFACTURERS m ON m.MAUN_ID = i.MAUN_ID
+        LEFT JOIN TaxRates t ON t.TaxId = e.TaxId
+    WHERE e.OrderNo = @OrderNo ORDER BY e.ElementId;
+GO
+CREATE PROCEDURE dbo.InsertOrderElement @StockCode int, @Quantity real, @OrderNo int, @UnitPrice money, @Comments nvarchar(1024),
+    @BuyPrice money, @ElementStatus nvarchar(50), @TaxRate float, @TaxId int, @Spare nvarchar(50) AS
+BEGIN
+    INSERT INTO ORDER_ELEMENTS (StockCode, Quantity, OrderNo, UnitPrice, Comments, BuyPrice, ElementStatus, TaxRate, TaxId, Spare)
+    VALUES (@StockCode, @Quantity, @OrderNo, @UnitPrice, @Comments, @BuyPrice, @ElementStatus, @TaxRate, @TaxId, @Spare);
+    SELECT ElementId FROM ORDER_ELEMENTS WHERE ElementId = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.UpdateOrderElement @ElementId int, @StockCode int, @Quantity real, @OrderNo int, @UnitPrice money,
+    @Comments text, @BuyPrice money, @ElementStatus nvarchar(50), @TaxRate float, @TaxId int, @Spare nvarchar(50) AS
+    UPDATE ORDER_ELEMENTS SET StockCode = @StockCode, Quantity = @Quantity, OrderNo = @OrderNo, UnitPrice = @UnitPrice,
+        Comments = @Comments, BuyPrice = @BuyPrice, ElementStatus = @ElementStatus, TaxRate = @TaxRate, TaxId = @TaxId,
+        Spare = @Spare
+    WHERE ElementId = @ElementId;
+GO
+CREATE PROCEDURE dbo.DeleteOrderElement @ElementId int AS
+    DELETE FROM ORDER_ELEMENTS WHERE ElementId = @ElementId;
+GO
+-- One of the stock item at its retail price ex VAT, with the item's tax rate and cost.
+CREATE PROCEDURE dbo.InsertPosOrderItem @OrderNo int, @ItemId int AS
+    INSERT INTO ORDER_ELEMENTS (StockCode, Quantity, OrderNo, UnitPrice, BuyPrice, ElementStatus, TaxRate, TaxId)
+    SELECT i.StockId, 1, @OrderNo, ROUND(i.COST_PRICE / (100 - ISNULL(i.Retail_Margin, 0)) * 100, 2), i.COST_PRICE,
+        CASE WHEN i.STOCK_LEVEL = 0 THEN 'Out of stock' ELSE 'In stock' END, ISNULL(t.TaxRate, 0), i.TaxId
+    FROM ITEMS i LEFT JOIN TaxRates t ON t.TaxId = i.TaxId
+    WHERE i.StockId = @ItemId;
+GO
+CREATE PROCEDURE dbo.GetOrderElementsBrief @OrderNo int AS
+    SELECT e.ElementId AS Item_Id, e.StockCode AS Stock_Code, i.DESCRIPTION, e.UnitPrice AS ExVatPrice,
+        ROUND(e.UnitPrice * (100 + ISNULL(e.TaxRate, 0)) / 100, 2) AS IncVatPrice, e.Comments, e.Quantity
+    FROM ORDER_ELEMENTS e LEFT JOIN ITEMS i ON i.StockId = e.StockCode
+    WHERE e.OrderNo = @OrderNo ORDER BY e.ElementId;
+GO
+CREATE PROCEDURE dbo.UpdateOrderElementQty @OrderDetailsId int, @Quantity real AS
+    UPDATE ORDER_ELEMENTS SET Quantity = @Quantity WHERE ElementId = @OrderDetailsId;
+GO
+CREATE PROCEDURE dbo.UpdateOrderElementSellPrice @SellPrice money, @OrderDetailsId int AS
+    UPDATE ORDER_ELEMENTS SET UnitPrice = @SellPrice WHERE ElementId = @OrderDetailsId;
+GO
+CREATE PROCEDURE dbo.GetOrderElementTaxRate @ItemId int AS
+    SELECT TaxRate FROM ORDER_ELEMENTS WHERE ElementId = @ItemId;
+GO
+CREATE PROCEDURE dbo.UpdateOrderElementStatus @OrderNo int, @ElementStatus nvarchar(50) AS
+    UPDATE ORDER_ELEMENTS SET ElementStatus = @ElementStatus WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderElementComment @ItemId int AS
+    SELECT Comments AS COMMENTS FROM ORDER_ELEMENTS WHERE ElementId = @ItemId;
+GO
+CREATE PROCEDURE dbo.UpdateOrderElementComments @ItemId int, @Comments ntext AS
+    UPDATE ORDER_ELEMENTS SET Comments = @Comments WHERE ElementId = @ItemId;
+GO
+CREATE PROCEDURE dbo.GetOrderElementSpare @ItemId int AS
+    SELECT Spare FROM ORDER_ELEMENTS WHERE ElementId = @ItemId;
+GO
+CREATE PROCEDURE dbo.UpdateOrderElementSpare @ItemId int, @Spare nvarchar(50) AS
+    UPDATE ORDER_ELEMENTS SET Spare = @Spare WHERE ElementId = @ItemId;
+GO
+-- Totals: the lines' prices ex VAT, their VAT at each line's rate, and the payments taken.
+CREATE PROCEDURE dbo.GetOrderSubTotal @OrderNo int, @SubTotal money OUTPUT AS
+    SELECT @SubTotal = ISNULL(SUM(UnitPrice * Quantity), 0) FROM ORDER_ELEMENTS WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderVat @OrderNo int, @VAT money OUTPUT AS
+    SELECT @VAT = ROUND(ISNULL(SUM(UnitPrice * Quantity * TaxRate / 100), 0), 2) FROM ORDER_ELEMENTS WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderTotal @OrderNo int, @Total money OUTPUT AS
+    SELECT @Total = ROUND(ISNULL(SUM(UnitPrice * Quantity * (100 + TaxRate) / 100), 0), 2) FROM ORDER_ELEMENTS WHERE OrderNo = @OrderNo;
+GO
+CREATE PROCEDURE dbo.GetOrderDeposit @OrderNo int, @Deposit money OUTPUT AS
+    SELECT @Deposit = ISNULL(SUM(ISNULL(CashAmount, 0) + ISNULL(CardAmount, 0) + ISNULL(ChequeAmount, 0) + ISNULL(OtherAmount, 0)), 0)
+    FROM ORDER_PAYMENTS WHERE OrderNo = @OrderNo;
+GO
+
+-- ===================== Order status and type lookups =====================
+CREATE PROCEDURE dbo.SelectOrderStatus AS
+    SELECT StatusId, OrderStatus FROM ORDER_STATUS ORDER BY StatusId;
+GO
+CREATE PROCEDURE dbo.SelectOrderElementsStatus AS
+    SELECT StatusId, OrderElementStatus FROM ORDER_ELEMENT_STATUS ORDER BY StatusId;
+GO
+CREATE PROCEDURE dbo.GetOrderTypes AS
+    SELECT OrderTypeId, Description FROM ORDER_TYPES ORDER BY OrderTypeId;
+GO
+CREATE PROCEDURE dbo.GetOrderTypesLookup AS
+    SELECT OrderTypeId, Description FROM ORDER_TYPES ORDER BY OrderTypeId;
+GO
+CREATE PROCEDURE dbo.GetOrderStatusDefault AS
+    SELECT StatusId FROM ORDER_STATUS WHERE IsDefault = 1;
+GO
+CREATE PROCEDURE dbo.GetOrderStatusNewOrder AS
+    SELECT StatusId FROM ORDER_STATUS WHERE OrderStatus = 'New Order';
+GO
+CREATE PROCEDURE dbo.GetOrderStatusComplete AS
+    SELECT StatusId FROM ORDER_STATUS WHERE OrderStatus = 'Complete';
+GO
+CREATE PROCEDURE dbo.GetOrderTypeShopSale AS
+    SELECT OrderTypeId FROM ORDER_TYPES WHERE Description = 'Shop Sale';
+GO
+CREATE PROCEDURE dbo.GetOrderNumColumns @ListViewId int AS
+    SELECT COUNT(*) FROM ListViewColumns WHERE ListViewId = @ListViewId;
+GO
+
+-- ===================== Job assignments =====================
+CREATE PROCEDURE dbo.GetJobAssignmentsByOrderNo @OrderNo int AS
+    SELECT OrderNo, UserId FROM JobAssignments WHERE OrderNo = @OrderNo ORDER BY UserId;
+GO
+CREATE PROCEDURE dbo.InsertJobAssignments @OrderNo int, @UserId int AS
+    INSERT INTO JobAssignments (OrderNo, UserId) VALUES (@OrderNo, @UserId);
+GO
+CREATE PROCEDURE dbo.DeleteJobAssignments @Original_OrderNo int, @Original_UserId int AS
+    DELETE FROM JobAssignments WHERE OrderNo = @Original_OrderNo AND UserId = @Original_UserId;
+GO
+-- The orders assigned to a user that are not complete.
+CREATE PROCEDURE dbo.GetActiveOrdersByUserId @UserId int AS
+    SELECT o.OrderNo AS ORDER_NO, o.DatePlaced AS DATE_PLACED, c.Company, c.FIRST_NAME, c.Surname, s.OrderStatus AS ORDER_STATUS,
+        o.Comments AS COMMENTS, o.DueDate, o.Scheduled, o.Priority
+    FROM JobAssignments j INNER JOIN ORDERS o ON o.OrderNo = j.OrderNo LEFT JOIN ORDER_STATUS s ON s.StatusId = o.StatusId
+        LEFT JOIN CUSTOMERS c ON c.CustomerId = o.CustomerNo
+    WHERE j.UserId = @UserId AND ISNULL(s.OrderStatus, '') <> 'Complete'
+    ORDER BY o.DueDate, o.OrderNo;
+GO
+
+-- ===================== Payments =====================
+CREATE PROCEDURE dbo.InsertOrderPayment @OrderNo int, @CashAmount money, @CardAmount money, @ChequeAmount money,
+    @OtherAmount money, @TakenBy int AS
+BEGIN
+    INSERT INTO ORDER_PAYMENTS (OrderNo, CashAmount, CardAmount, ChequeAmount, OtherAmount, DatePaid, TakenBy)
+    VALUES (@OrderNo, @CashAmount, @CardAmount, @ChequeAmount, @OtherAmount, GETDATE(), @TakenBy);
+    SELECT OrderPaymentsId, OrderNo, CashAmount, CardAmount, ChequeAmount, OtherAmount, DatePaid, TakenBy
+    FROM ORDER_PAYMENTS WHERE OrderPaymentsId = SCOPE_IDENTITY();
+END
+GO
+CREATE PROCEDURE dbo.GetOrderPayment @OrderPaymentsId int AS
+    SELECT OrderPaymentsId, OrderNo, CashAmount, CardAmount, ChequeAmount, OtherAmount, DatePaid, TakenBy
+    FROM ORDER_PAYMENTS WHERE OrderPaymentsId = @OrderPaymentsId;
+GO
+
+-- ===================== Business figures =====================
+-- Hours clocked on jobs that started inside the range.
+CREATE PROCEDURE dbo.GetHoursBooked @StartDate datetime, @EndDate datetime AS
+    SELECT ISNULL(SUM(DATEDIFF(minute, ClockOnTime, ClockOffTime)), 0) / 60.0 FROM JobHours
+    WHERE ClockOnTime BETWEEN @StartDate AND @EndDate AND ClockOffTime IS NOT NULL;
+GO
+-- Orders completed (complete status, paid) inside the range.
+CREATE PROCEDURE dbo.GetJobsCompleted @StartDate datetime, @EndDate datetime AS
+    SELECT COUNT(*) FROM ORDERS o INNER JOIN ORDER_STATUS s ON s.StatusId = o.StatusId
+    WHERE s.OrderStatus = 'Complete' AND o.DatePaid BETWEEN @StartDate AND @EndDate;
+GO
+-- Sales ex VAT of the orders invoiced inside the range.
+CREATE PROCEDURE dbo.GetMonthlyTurnover @StartDate datetime, @EndDate datetime AS
+    SELECT ISNULL(SUM(e.UnitPrice * e.Quantity), 0) FROM ORDER_ELEMENTS e INNER JOIN ORDERS o ON o.OrderNo = e.OrderNo
+    WHERE o.Invoiced = 1 AND o.DateInvoiced BETWEEN @StartDate AND @EndDate;
+GO
+CREATE PROCEDURE dbo.GetProblemOrderCount AS
+    SELECT COUNT(*) FROM ORDERS o INNER JOIN ORDER_STATUS s ON s.StatusId = o.StatusId WHERE s.OrderStatus = 'Problem';
+GO
+
 -- ===================== Seed rows =====================
 INSERT INTO Users (UserName, Password, Active, LastLogon, Email, ReceiveAllInternalNotes)
 VALUES ('Administrator', NULL, 1, NULL, NULL, 0);
@@ -825,8 +1180,27 @@ INSERT INTO Permissions (Mnemonic, Description, CategoryDescription) VALUES ('OR
 INSERT INTO Permissions (Mnemonic, Description, CategoryDescription) VALUES ('STOCK_EDIT', 'Edit stock items', 'Stock');
 INSERT INTO TaxRates (TaxCode, TaxRate, TaxDescription, IsDefault) VALUES ('S', 17.5, 'Standard', 1);
 INSERT INTO TaxRates (TaxCode, TaxRate, TaxDescription, IsDefault) VALUES ('Z', 0, 'Zero rated', 0);
-INSERT INTO ListViewColumns (ListViewName, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES ('lvwCustomers', 'Customer No', 80, 'CustomerNo', 'Integer', 'Left', 1);
-INSERT INTO ListViewColumns (ListViewName, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES ('lvwCustomers', 'Company', 150, 'Company', 'String', 'Left', 1);
+INSERT INTO ListViews (ListViewId, ListViewName) VALUES (1, 'lvwCustomers');
+INSERT INTO ListViews (ListViewId, ListViewName) VALUES (2, 'lvwOrders');
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (1, 'Customer No', 80, 'CustomerNo', 'Integer', 'Left', 1);
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (1, 'Company', 150, 'Company', 'String', 'Left', 1);
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (2, 'Order No', 70, 'ORDER_NO', 'Integer', 'Left', 1);
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (2, 'Date', 90, 'DATE_PLACED', 'Date', 'Left', 1);
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (2, 'Customer', 150, 'Surname', 'String', 'Left', 1);
+INSERT INTO ListViewColumns (ListViewId, Text, Width, Name, DataTypeName, TextAlignType, Visible) VALUES (2, 'Status', 100, 'ORDER_STATUS', 'String', 'Left', 1);
+INSERT INTO ORDER_STATUS (OrderStatus, IsDefault) VALUES ('Quote in progress', 0);
+INSERT INTO ORDER_STATUS (OrderStatus, IsDefault) VALUES ('New Order', 1);
+INSERT INTO ORDER_STATUS (OrderStatus, IsDefault) VALUES ('In Progress', 0);
+INSERT INTO ORDER_STATUS (OrderStatus, IsDefault) VALUES ('Problem', 0);
+INSERT INTO ORDER_STATUS (OrderStatus, IsDefault) VALUES ('Complete', 0);
+INSERT INTO ORDER_ELEMENT_STATUS (OrderElementStatus) VALUES ('In stock');
+INSERT INTO ORDER_ELEMENT_STATUS (OrderElementStatus) VALUES ('Out of stock');
+INSERT INTO ORDER_ELEMENT_STATUS (OrderElementStatus) VALUES ('Ordered');
+INSERT INTO ORDER_ELEMENT_STATUS (OrderElementStatus) VALUES ('Waiting to Go');
+INSERT INTO ORDER_ELEMENT_STATUS (OrderElementStatus) VALUES ('Delivered');
+INSERT INTO ORDER_TYPES (Description) VALUES ('Shop Sale');
+INSERT INTO ORDER_TYPES (Description) VALUES ('Trade Sale');
+INSERT INTO ORDER_TYPES (Description) VALUES ('Workshop Job');
 INSERT INTO Config (Mnemonic, Description, Value) VALUES ('BUG_REPORT_URL', 'Bug report url', '');
 INSERT INTO Config (Mnemonic, Description, Value) VALUES ('COMPANY_NAME', 'Company name', 'Pelviria Workshop');
 INSERT INTO Config (Mnemonic, Description, Value) VALUES ('COMPANY_START_YEAR', 'Company start year', '2005');

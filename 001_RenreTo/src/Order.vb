@@ -239,7 +239,7 @@ Public Class Order
         'daOrderType
         '
         Me.daOrderType.SelectCommand = Me.SqlCommand1
-        Me.daOrderType.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "GetOrderTypesLookup", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("OrderTypeId", "OrderTypeId"), New System.Data.Common.DataColumnMapping("Description", "Description")})})
+        Me.daOrderType.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "OrderTypes", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("OrderTypeId", "OrderTypeId"), New System.Data.Common.DataColumnMapping("Description", "Description")})})
         '
         'SqlCommand1
         '
@@ -514,8 +514,9 @@ Public Class Order
     End Function
 
     ''' <summary>
-    ''' Creates a new order with the source order's lines. Prices, buy prices and stock statuses
-    ''' come from the current stock data rather than from the source lines.
+    ''' Creates a new order with the source order's lines. Prices come from the source lines when
+    ''' UseOriginalPrices is set, else from the current stock data; buy prices and stock statuses
+    ''' always come from the current stock data.
     ''' </summary>
     Public Function CopyOrder(ByVal SourceOrderNo As Integer, ByVal UseOriginalPrices As Boolean) As Integer
         'Returns Order No of newly created order
@@ -577,7 +578,11 @@ Public Class Order
 
                 Try
 
-                    NewOrderElementsRow.UnitPrice = StockItem.GetStockSellPrice(ELe.StockCode)
+                    If UseOriginalPrices AndAlso Not ELe.IsUnitPriceNull Then
+                        NewOrderElementsRow.UnitPrice = ELe.UnitPrice
+                    Else
+                        NewOrderElementsRow.UnitPrice = StockItem.GetStockSellPrice(ELe.StockCode)
+                    End If
                 Catch err As Exception
                     Throw err
                 End Try

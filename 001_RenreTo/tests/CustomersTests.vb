@@ -1,7 +1,7 @@
 Public Class CustomersTests
     Inherits TestDatabase
 
-    Private Shared Function AddCustomer(first As String, surname As String, company As String, town As String) As Integer
+    Friend Shared Function AddCustomer(first As String, surname As String, company As String, town As String) As Integer
         Dim customers As New Customers
         Dim ds As New dsCustomer
         Dim row = ds.GetCustomerById.NewGetCustomerByIdRow()

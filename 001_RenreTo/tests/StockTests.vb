@@ -1,8 +1,15 @@
 Public Class StockTests
     Inherits TestDatabase
 
+    Private Shared lastEan As Integer = 7000000
+
+    Friend Shared Function NextEan() As String
+        lastEan += 1
+        Return CStr(lastEan)
+    End Function
+
     ''' <summary>Creates a stock item through dsItem, as the stock editor does, and returns its SKU.</summary>
-    Friend Shared Function NewItem(description As String, ean As String, cost As Decimal, retailMargin As Double, Optional typeId As Integer = 0, Optional vendorId As Integer = 0) As Integer
+    Friend Shared Function NewItem(description As String, ean As String, cost As Decimal, retailMargin As Double, Optional typeId As Integer = 0, Optional vendorId As Integer = 0, Optional taxCode As String = Nothing) As Integer
         Dim ds As New dsItem
         Dim row = ds.ITEMS.NewITEMSRow()
         row.StockCode = ean.Substring(3)
@@ -26,7 +33,7 @@ Public Class StockTests
         row.ReorderWhenLow = False
         row.Retail_Margin = retailMargin
         row.Trade_Margin = 25
-        row.TaxId = New Tax().GetDefaultTaxId()
+        row.TaxId = If(taxCode Is Nothing, New Tax().GetDefaultTaxId(), New Tax().GetTaxIdByTaxCode(taxCode))
         dsItem.InsertItems(row)
         Return CInt(New Stock().GetSKUFromEAN(ean))
     End Function
