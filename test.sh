@@ -12,6 +12,7 @@ fail_build() { echo "build failed: $1"; echo "0 passed, 1 failed"; exit 1; }
 dotnet build stubs/SqlServer/SqlServer.csproj -nologo -v q || fail_build stubs/SqlServer
 dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || fail_build 002_PelviriaRestorer
 dotnet build 004_AxGalleRio/example/EditorExample.csproj -nologo -v q || fail_build EditorExample
+dotnet build 001_RenreTo/example/RenreToExample.vbproj -nologo -v q || fail_build RenreToExample
 for p in $TESTS; do dotnet build "$p" -nologo -v q || fail_build "$p"; done
 
 rm -rf run/test && mkdir -p run/test/registry
