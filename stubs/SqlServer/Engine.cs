@@ -124,7 +124,7 @@ public class Session : IDisposable
     int generation;
     long rowCount;
     string lastSql;
-    static readonly string[] StatementStarts = { "BEGIN", "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "RETURN", "EXEC", "EXECUTE", "DECLARE", "IF", "PRINT", "WHILE" };
+    static readonly string[] StatementStarts = { "BEGIN", "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "RETURN", "EXEC", "EXECUTE", "DECLARE", "IF" };
 
     public Session(Server server, string catalog) { this.server = server; this.catalog = catalog; }
 
@@ -146,18 +146,8 @@ public class Session : IDisposable
                     _ => Values.ToText(x),
                 })));
                 db.CreateFunction("YEAR", (string d) => d == null ? (long?)null : Values.ToDate(d).Year);
-                db.CreateFunction("MONTH", (string d) => d == null ? (long?)null : Values.ToDate(d).Month);
-                db.CreateFunction("DAY", (string d) => d == null ? (long?)null : Values.ToDate(d).Day);
-                db.CreateFunction("DATEADD", (string part, double n, string d) => d == null ? null : Values.FormatDate(part.ToLowerInvariant() switch
-                {
-                    "year" or "yy" => Values.ToDate(d).AddYears((int)n), "month" or "mm" => Values.ToDate(d).AddMonths((int)n),
-                    "hour" or "hh" => Values.ToDate(d).AddHours(n), "minute" or "mi" => Values.ToDate(d).AddMinutes(n), _ => Values.ToDate(d).AddDays(n),
-                }));
                 db.CreateFunction("DATEDIFF", (string part, string a, string b) => a == null || b == null ? (long?)null : part.ToLowerInvariant() switch
                 {
-                    "year" or "yy" => Values.ToDate(b).Year - Values.ToDate(a).Year,
-                    "month" or "mm" => (Values.ToDate(b).Year - Values.ToDate(a).Year) * 12 + Values.ToDate(b).Month - Values.ToDate(a).Month,
-                    "hour" or "hh" => (long)(Values.ToDate(b) - Values.ToDate(a)).TotalHours,
                     "minute" or "mi" => (long)(Values.ToDate(b) - Values.ToDate(a)).TotalMinutes,
                     _ => (long)(Values.ToDate(b).Date - Values.ToDate(a).Date).TotalDays,
                 });
@@ -228,7 +218,6 @@ public class Session : IDisposable
         proc = proc[(proc.LastIndexOf('.') + 1)..].ToLowerInvariant();
         if (proc == "sp_executesql")
         {
-            var vars = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
             Execute((string)ps[0].Value, ps.Skip(2).ToList(), resp);
             resp.ReturnStatus(0);
             resp.ProcDone();
@@ -319,10 +308,10 @@ public class Session : IDisposable
             p++;
             return block;
         }
-        if (first.Is("IF") || first.Is("WHILE"))
+        if (first.Is("IF"))
         {
             p++;
-            var s = new Stmt { Kind = first.Text.ToUpperInvariant() };
+            var s = new Stmt { Kind = "IF" };
             int depth = 0;
             while (p < t.Count && !(depth == 0 && t[p].Kind == 'w' && StatementStarts.Contains(t[p].Text.ToUpperInvariant()) && s.Tokens.Count > 0))
             {
@@ -365,15 +354,11 @@ public class Session : IDisposable
                 if (Truth(s.Tokens, vars)) Exec(s.Body[0], vars, resp);
                 else if (s.Else != null) Exec(s.Else, vars, resp);
                 return;
-            case "WHILE":
-                while (Truth(s.Tokens, vars)) Exec(s.Body[0], vars, resp);
-                return;
             case "RETURN":
                 throw new ReturnException { Value = s.Tokens.Count > 1 ? Scalar(s.Tokens.Skip(1).ToList(), vars) : null };
             case "DECLARE":
                 Declare(s.Tokens, vars);
                 return;
-            case "PRINT": return;
             case "SET":
                 if (s.Tokens.Count > 1 && s.Tokens[1].Kind == 'v')
                 {
@@ -635,7 +620,6 @@ public class Session : IDisposable
                 if (limit.StartsWith("@")) limit = "@v_" + limit[1..].ToLowerInvariant();
                 continue;
             }
-            if (k.Is("WITH") && i + 1 < t.Count && t[i + 1].Text == "(" && i + 2 < t.Count && t[i + 2].Is("NOLOCK")) { i += 3; continue; }
             if (k.Kind == 'v')
             {
                 if (k.Text.StartsWith("@@"))
@@ -656,9 +640,7 @@ public class Session : IDisposable
                 if (u == "SCOPE_IDENTITY" && call) { o.Add("last_insert_rowid()"); i += 2; continue; }
                 if (u == "GETDATE" && call) { o.Add("strftime('%Y-%m-%d %H:%M:%f','now','localtime')"); i += 2; continue; }
                 if (u == "ISNULL" && call) { o.Add("IFNULL"); continue; }
-                if (u == "LEN" && call) { o.Add("length"); continue; }
-                if (u == "SUBSTRING" && call) { o.Add("substr"); continue; }
-                if ((u == "DATEADD" || u == "DATEDIFF") && call) { o.Add(u); o.Add("("); o.Add("'" + t[i + 2].Text + "'"); i += 2; continue; }
+                if (u == "DATEDIFF" && call) { o.Add(u); o.Add("("); o.Add("'" + t[i + 2].Text + "'"); i += 2; continue; }
                 if (createTable && u == "IDENTITY" && call)
                 {
                     i += 5;

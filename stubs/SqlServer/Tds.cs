@@ -221,7 +221,7 @@ public class TdsSession : IResponse
             if (nameLen == 0xFFFF)
             {
                 int id = BitConverter.ToUInt16(d, p); p += 2;
-                name = id switch { 10 => "sp_executesql", 12 => "sp_prepexec", _ => "proc" + id };
+                name = id == 10 ? "sp_executesql" : "proc" + id;
             }
             else { name = Encoding.Unicode.GetString(d, p, nameLen * 2); p += nameLen * 2; }
             p += 2; // option flags
