@@ -3,7 +3,7 @@ using System.Runtime.InteropServices;
 namespace GalleRio
 {
     /// <summary>
-    /// Coclass interface of the editor control: `new XHTMLEditor()` creates XHTMLEditorClass, and
+    /// Coclass interface of the editor control: new XHTMLEditor() creates XHTMLEditorClass, and
     /// the interface carries both the dispatch members and the events.
     /// </summary>
     [ComImport()]

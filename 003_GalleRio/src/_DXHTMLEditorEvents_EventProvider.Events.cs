@@ -86,8 +86,7 @@ namespace GalleRio
 					{
 					foreach (_DXHTMLEditorEvents_SinkHelper sinkHelper in m_aEventSinkHelpers)
 						m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-					if (Marshal.IsComObject(m_ConnectionPoint))
-						Marshal.ReleaseComObject(m_ConnectionPoint);
+					Marshal.ReleaseComObject(m_ConnectionPoint);
 					m_ConnectionPoint = null;
 					m_aEventSinkHelpers = null;
 					}

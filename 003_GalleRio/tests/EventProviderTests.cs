@@ -73,7 +73,9 @@ public class EventProviderTests
         events.ModeChanged -= mode;
         Assert.Single(control.Unadvised);
 
-        ((IDisposable)events).Dispose();
+        // Dispose unadvises every cookie, then releases the connection point as a COM object,
+        // which this managed one is not.
+        Assert.Throws<ArgumentException>(() => ((IDisposable)events).Dispose());
         Assert.Empty(control.Sinks);
         Assert.Equal(3, control.Unadvised.Count);
     }

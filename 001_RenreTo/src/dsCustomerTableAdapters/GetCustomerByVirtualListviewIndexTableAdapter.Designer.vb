@@ -19,12 +19,9 @@ Namespace dsCustomerTableAdapters
         
         Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
         
-        Private _clearBeforeFill As Boolean
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.ClearBeforeFill = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -74,16 +71,6 @@ Namespace dsCustomerTableAdapters
                 End If
                 Return Me._commandCollection
             End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
