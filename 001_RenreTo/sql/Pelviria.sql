@@ -963,7 +963,7 @@ CREATE PROCEDURE dbo.GetOrders @SearchStr nvarchar(50), @Status nvarchar(50), @P
 GO
 CREATE PROCEDURE dbo.GetOrdersBrief @SearchTerm varchar(50) AS
     SELECT o.OrderNo AS Order_No, LTRIM(CONCAT(c.FIRST_NAME, ' ', c.Surname)) AS FullName, o.DatePlaced AS Date_Placed,
-        s.OrderStatus AS Order_Status, u.UserName AS Username, c.Company
+        s.OrderStatus AS Order_Status, ISNULL(u.UserName, '') AS Username, c.Company
     FROM ORDERS o LEFT JOIN ORDER_STATUS s ON s.StatusId = o.StatusId LEFT JOIN CUSTOMERS c ON c.CustomerId = o.CustomerNo
         LEFT JOIN Users u ON u.UserId = o.RaisedBy
     WHERE CAST(o.OrderNo AS nvarchar(10)) = @SearchTerm OR c.FIRST_NAME LIKE CONCAT('%', @SearchTerm, '%')

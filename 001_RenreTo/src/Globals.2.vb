@@ -1,9 +1,5 @@
 Imports System.Data.SqlClient
 
-Public Enum WarrantyType
-    Advance = 0
-    NonAdvance = 1
-End Enum
 Public Module Globals
     Function GetConnString() As String
         Dim ar As New System.Configuration.AppSettingsReader

@@ -1,6 +1,10 @@
 Imports System.Threading
 Imports System.Security.Cryptography
 Imports BNRendaroBusinessLogic.Config
+Public Enum WarrantyType
+    Advance = 0
+    NonAdvance = 1
+End Enum
 Public Class Globals
 
     Public Shared Function GetConnString() As String

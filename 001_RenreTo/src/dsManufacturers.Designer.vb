@@ -373,6 +373,8 @@ Public Class dsManufacturers
             MyBase.Columns.Add(Me.columnMANUFACTURER_NAME)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnMAUN_ID}, true))
             Me.columnMAUN_ID.AutoIncrement = true
+            Me.columnMAUN_ID.AutoIncrementSeed = -1
+            Me.columnMAUN_ID.AutoIncrementStep = -1
             Me.columnMAUN_ID.AllowDBNull = false
             Me.columnMAUN_ID.ReadOnly = true
             Me.columnMAUN_ID.Unique = true

@@ -45,7 +45,7 @@ Partial Public Class dsUsers
             da.Connection = objConn
 
             'Fill the dataset
-            Call da.Fill(ds, 1)
+            Call da.Fill(ds, ShowActive)
         Catch ex As Exception
             Throw ex
         Finally

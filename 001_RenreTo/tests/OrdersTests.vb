@@ -98,6 +98,10 @@ Public Class OrdersTests
         Assert.Equal("Copy of " & orderNo, copy.Comments)
         Assert.Equal(customerId, New Order().GetOrderCustomerNo(original))
         Assert.Equal(CInt(New Config().SysDefaultQuoteInProgressStatus), copy.GetDataset().GetOrder(0).StatusId)
+        ' A copy is raised by nobody: the brief search lists it with an empty user name.
+        Dim brief = New Order().FindOrdersBrief("Source").GetOrdersBrief1
+        Assert.Equal("Administrator", brief.FindByOrder_No(orderNo).Username)
+        Assert.Equal("", brief.FindByOrder_No(original).Username)
     End Sub
 
     <Fact>
@@ -212,13 +216,8 @@ Public Class OrdersTests
         Assert.Equal(orderNo, reader("ORDER_NO"))
         Assert.False(reader.Read())
 
-        ' Both tables of the dataset go through the manager in one transaction.
-        Dim conn As New SqlClient.SqlConnection(Globals.GetConnString())
-        Dim jobs As New dsOrdersTableAdapters.JobAssignmentsTableAdapter
-        Dim jobs1 As New dsOrdersTableAdapters.JobAssignments1TableAdapter
-        Connect(jobs, conn)
-        Connect(jobs1, conn)
-        Dim manager As New dsOrdersTableAdapters.TableAdapterManager With {.JobAssignmentsTableAdapter = jobs, .JobAssignments1TableAdapter = jobs1}
+        ' Both tables of the dataset go through the manager in one transaction on its connection.
+        Dim manager As New dsOrdersTableAdapters.TableAdapterManager With {.Connection = New SqlClient.SqlConnection(Globals.GetConnString()), .JobAssignmentsTableAdapter = New dsOrdersTableAdapters.JobAssignmentsTableAdapter, .JobAssignments1TableAdapter = New dsOrdersTableAdapters.JobAssignments1TableAdapter}
         Dim ds As New dsOrders
         ds.JobAssignments.AddJobAssignmentsRow(other, userId)
         ds.JobAssignments1.AddJobAssignments1Row(other, dsUsers.GetAdminUserId())

@@ -68,12 +68,14 @@ Public Class SettingsTests
     Public Sub ConfigTableLoadsAndUpdatesAndListViewColumnsAreRead()
         Dim table = dsConfig.GetConfigDataTable()
         Dim row = table.Select("Mnemonic = 'REPORTS_PATH'")(0)
-        row("Value") = "/reports"
+        ' Longer than 50 characters: the value is saved whole.
+        Dim path = "/srv/pelviria/shared/reports/workshop/monthly/2026/december/"
+        row("Value") = path
         dsConfig.UpdateConfigDataTable(table)
         Dim again As New dsConfig.ConfigDataTable
         dsConfig.FillConfigDataTable(again)
-        Assert.Equal("/reports", again.Select("Mnemonic = 'REPORTS_PATH'")(0)("Value"))
-        Assert.Equal("/reports", New Config().ReportsPath)
+        Assert.Equal(path, again.Select("Mnemonic = 'REPORTS_PATH'")(0)("Value"))
+        Assert.Equal(path, New Config().ReportsPath)
 
         Dim columns = dsConfig.GetListViewColumnsReader2("lvwCustomers")
         Assert.Equal(2, columns.Count)

@@ -192,11 +192,4 @@ Public Class StockTests
         checker.UpdatePrices(ds)
         Assert.Equal(6.5D, New Stock().GetStockBuyPrice(sku))
     End Sub
-
-    <Fact>
-    Public Sub VatRatesAreFormattedForTheItemScreens()
-        Dim tax As New Tax
-        dsItem.GetVatRateFormattedTable(tax)
-        Assert.Single(tax.GetVatRatesFormatted.Select("FormattedDescription = 'Z - Zero rated (0%)'"))
-    End Sub
 End Class

@@ -23,9 +23,8 @@ Public Class SuppliersManufacturersTests
         suppliers.GetSuppliersBySearchString(none, "no such supplier")
         Assert.Empty(none.VENDORS)
 
-        ' The adapter is given its connection as the library's own callers give it (a Friend property).
         Dim adapter As New dsSuppliersTableAdapters.VENDORSTableAdapter
-        adapter.GetType().GetProperty("Connection", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(adapter, New SqlClient.SqlConnection(Globals.GetConnString()))
+        OrdersTests.Connect(adapter, New SqlClient.SqlConnection(Globals.GetConnString()))
         Assert.Single(adapter.GetDataBy("Acme").Select("VENDOR_ID = " & id))
         suppliers.DeleteSuppliers(id)
         Dim all As New dsSuppliers
@@ -42,6 +41,16 @@ Public Class SuppliersManufacturersTests
         manufacturers.UpdateManufacturers(ds)
         Dim id = ds.MANUFACTURER_LOOKUP(0).MAUN_ID
         Assert.Equal("Shimano", manufacturers.GetManufacturerName(id))
+
+        ' Another screen saves one meanwhile; then two new ones go in one save.
+        Dim other As New dsManufacturers
+        other.MANUFACTURER_LOOKUP.AddMANUFACTURER_LOOKUPRow("SRAM")
+        Call New Manufacturers().UpdateManufacturers(other)
+        ds.MANUFACTURER_LOOKUP.AddMANUFACTURER_LOOKUPRow("Brooks")
+        ds.MANUFACTURER_LOOKUP.AddMANUFACTURER_LOOKUPRow("Fizik")
+        manufacturers.UpdateManufacturers(ds)
+        Assert.Equal("Brooks", manufacturers.GetManufacturerName(ds.MANUFACTURER_LOOKUP(1).MAUN_ID))
+        Assert.Equal("Fizik", manufacturers.GetManufacturerName(ds.MANUFACTURER_LOOKUP(2).MAUN_ID))
 
         Dim loaded As New dsManufacturers
         manufacturers.FillManufacturers(loaded)

@@ -89,11 +89,21 @@ Public Class TaxAndFiguresTests
         Assert.Equal(completed + 1, general.GetCompletedJobs(today, tomorrow))
         Assert.Equal(oldTurnover, general.GetTurnover(lastYearStart, lastYearEnd))
         Assert.Equal(oldCompleted, general.GetCompletedJobs(lastYearStart, lastYearEnd))
-        Assert.Equal(0D, general.GetHoursBooked(lastYearStart, lastYearEnd))
 
         Dim problems = general.GetProblemOrderCount()
         Dim problem = CInt(dsOrderStatus.GetOrderStatus().Select("OrderStatus = 'Problem'")(0)("StatusId"))
         order.UpdateOrderStatus(orderNo, problem)
         Assert.Equal(problems + 1, general.GetProblemOrderCount())
+    End Sub
+
+    <Fact>
+    Public Sub HoursBookedSumTheClosedClockOnsInsideTheRange()
+        Dim start = New Date(2001, 3, 1), finish = New Date(2001, 3, 2)
+        Dim admin = dsUsers.GetAdminUserId()
+        BookHours(1, admin, start.AddHours(9), start.AddHours(10.5))
+        BookHours(1, admin, start.AddHours(14), start.AddHours(14.5))
+        BookHours(1, admin, start.AddHours(15), Nothing)
+        BookHours(1, admin, finish.AddHours(9), finish.AddHours(12))
+        Assert.Equal(2D, New General().GetHoursBooked(start, finish))
     End Sub
 End Class

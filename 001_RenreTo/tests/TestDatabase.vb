@@ -18,4 +18,17 @@ Public Class TestDatabase
 
     Public Sub New()
     End Sub
+
+    ''' <summary>Writes a clock-on (and its clock-off, unless Nothing) as test data: no library call books hours.</summary>
+    Friend Shared Sub BookHours(orderNo As Integer, userId As Integer, clockOn As Date, clockOff As Date?)
+        Using conn As New SqlClient.SqlConnection(Globals.GetConnString())
+            Dim cmd As New SqlClient.SqlCommand("INSERT INTO JobHours (OrderNo, UserId, ClockOnTime, ClockOffTime) VALUES (@OrderNo, @UserId, @ClockOn, @ClockOff)", conn)
+            cmd.Parameters.AddWithValue("@OrderNo", orderNo)
+            cmd.Parameters.AddWithValue("@UserId", userId)
+            cmd.Parameters.AddWithValue("@ClockOn", clockOn)
+            cmd.Parameters.Add("@ClockOff", SqlDbType.DateTime).Value = If(clockOff.HasValue, CObj(clockOff.Value), DBNull.Value)
+            conn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 End Class

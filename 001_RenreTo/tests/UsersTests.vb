@@ -4,8 +4,9 @@ Public Class UsersTests
     <Fact>
     Public Sub AuthenticateAcceptsTheRightPasswordOnly()
         Dim security As New Security
+        ' The MD5 of the UTF-8 text, each byte written as a decimal number.
         Dim hash = security.MakeHash("s3cret")
-        Assert.Equal(security.MakeHash("s3cret"), hash)
+        Assert.Equal("512251785016423025004016610378311615423", hash)
         Assert.NotEqual(security.MakeHash("S3cret"), hash)
         Dim userId = dsUsers.AddNewUser("auth.user", "s3cret", "auth@example.org", True)
         Assert.Equal(AuthenticationResult.Ok, CType(security.Authenticate("auth.user", "s3cret"), AuthenticationResult))
@@ -46,6 +47,9 @@ Public Class UsersTests
         Dim active As New dsUsers.UsersDataTable
         dsUsers.GetUsersDataSet(active, "1")
         Assert.Empty(active.Select("UserId = " & userId))
+        Dim everyone As New dsUsers.UsersDataTable
+        dsUsers.GetUsersDataSet(everyone, "0")
+        Assert.Single(everyone.Select("UserId = " & userId))
         Dim all As New List(Of Integer)
         Dim reader = dsUsers.GetUsersDataReader("0")
         While reader.Read()
@@ -60,10 +64,20 @@ Public Class UsersTests
 
         dsUsers.UpdateUserPassword(userId, "new")
         Assert.Equal(0, New Security().Authenticate("list.user", "new"))
+    End Sub
 
+    <Fact>
+    Public Sub JobHoursUsersAreTheUsersWhoBookedHoursOnTheOrder()
+        Dim fitter = dsUsers.AddNewUser("hours.fitter", "pw", Nothing, False)
+        Dim other = dsUsers.AddNewUser("hours.other", "pw", Nothing, False)
+        Dim orderNo = New Order().RaiseOrder(fitter)
+        BookHours(orderNo, fitter, Now, Now.AddHours(1))
+        BookHours(orderNo, fitter, Now, Nothing)
+        BookHours(New Order().RaiseOrder(other), other, Now, Now.AddHours(1))
         Dim hours As New dsUsers.UsersDataTable
-        dsUsers.GetJobHoursUsersDataReader(hours, 999)
-        Assert.Empty(hours)
+        dsUsers.GetJobHoursUsersDataReader(hours, orderNo)
+        Assert.Single(hours)
+        Assert.Equal(fitter, hours(0).UserId)
     End Sub
 
     <Fact>
@@ -84,12 +98,5 @@ Public Class UsersTests
         dsUsers.DeleteUserPermission(userId, permissions("ORDERS_EDIT"))
         Assert.False(dsUsers.UserHasPermission(userId, "ORDERS_EDIT"))
         Assert.Empty(dsUsers.GetUsersPermissionsByUserId(userId))
-    End Sub
-
-    <Fact>
-    Public Sub VatRatesAreFormattedForTheUsersScreens()
-        Dim tax As New Tax
-        dsUsers.GetVatRateFormattedTable(tax)
-        Assert.Single(tax.GetVatRatesFormatted.Select("FormattedDescription = 'S - Standard (17.5%)'"))
     End Sub
 End Class

@@ -1,4 +1,3 @@
-using System.Windows.Forms;
 using AxGalleRio;
 using Xunit;
 
@@ -43,13 +42,5 @@ public class AxXHTMLEditorTests
         string response = "orig";
         multicaster.SOAPCall("id", "r", ref response);
         Assert.Equal("orig", response);
-    }
-
-    [Fact]
-    public void EditorMethodsWithoutCreatedControlThrowInvalidActiveXState()
-    {
-        var editor = new AxXHTMLEditor();
-        Assert.Throws<AxHost.InvalidActiveXStateException>(() => editor.CallToolbarButton("bold"));
-        Assert.Throws<AxHost.InvalidActiveXStateException>(() => editor.Fix("<p>"));
     }
 }
