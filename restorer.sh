@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Starts the SQL Server stand-in (127.0.0.1,14330, data in run/sql; the Pelviria catalog is created
-# from the schema script on the first start) and then the restorer, with a registry of its own in
+# Starts the SQL Server stand-in (127.0.0.1,14330, data in run/sql; the Pelviria and PelviriaDemo
+# catalogs are created from the schema script on the first start) and then the restorer, with a registry of its own in
 # run/registry. The first start shows the database settings dialog: enter 127.0.0.1,14330,
 # Pelviria and any user name and password.
 set -u
@@ -10,7 +10,9 @@ dotnet build stubs/SqlServer/SqlServer.csproj -nologo -v q || exit 1
 dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || exit 1
 mkdir -p run/registry
 SCRIPT=""
-[ -f run/sql/Data/Pelviria.mdf ] || SCRIPT="--script Pelviria=001_RenreTo/sql/Pelviria.sql"
+for c in Pelviria PelviriaDemo; do
+  [ -f run/sql/Data/$c.mdf ] || SCRIPT="$SCRIPT --script $c=001_RenreTo/sql/Pelviria.sql"
+done
 dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --port 14330 --data run/sql $SCRIPT > run/sqlserver.log 2>&1 &
 SERVER=$!
 trap 'kill $SERVER 2>/dev/null' EXIT

@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds every part and runs all tests under Mono against the SQL Server stand-in, which it starts
-# on 127.0.0.1,14330 with a fresh Pelviria catalog from 001_RenreTo/sql/Pelviria.sql.
+# on 127.0.0.1,14330 with fresh Pelviria and PelviriaDemo catalogs from 001_RenreTo/sql/Pelviria.sql.
 # Prints "N passed, N failed" last.
 set -u
 cd "$(dirname "$0")"
@@ -18,7 +18,7 @@ for p in $TESTS; do dotnet build "$p" -nologo -v q || fail_build "$p"; done
 rm -rf run/test && mkdir -p run/test/registry
 export MONO_REGISTRY_PATH="$ROOT/run/test/registry"
 dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --port 14330 --data run/test/sql \
-  --script Pelviria=001_RenreTo/sql/Pelviria.sql > run/test/sqlserver.log 2>&1 &
+  --script Pelviria=001_RenreTo/sql/Pelviria.sql --script PelviriaDemo=001_RenreTo/sql/Pelviria.sql > run/test/sqlserver.log 2>&1 &
 SERVER=$!
 trap 'kill $SERVER 2>/dev/null' EXIT
 for i in $(seq 1 60); do grep -q listening run/test/sqlserver.log && break; sleep 0.5; done

@@ -156,6 +156,8 @@ Public Class OrdersTests
         Dim copyId = orders.CopyCustomer(customerId)
         Assert.NotEqual(customerId, copyId)
         Assert.Equal("Filter Testcase", New Customers().GetCustomerName(copyId))
+        ' No customer copied: no identity in the procedure's scope.
+        Assert.Throws(Of InvalidCastException)(Function() orders.CopyCustomer(-1))
 
         Dim a, b As Integer
         Dim unpaid = TwoLineOrder(a, b)

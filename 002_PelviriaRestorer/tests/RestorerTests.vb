@@ -56,9 +56,10 @@ Public Class RestorerTests
         Return folder
     End Function
 
-    Private Shared Sub BackUpLiveCatalog(file As String)
+    ''' <summary>A backup on the stand-in is a copy of a catalog's file; it keeps the catalog's logical file names.</summary>
+    Private Shared Sub BackUp(catalog As String, file As String)
         Dim data = New Pelviria_Restorer.frmRestoreMain().GetDatabaseDataDirectory()
-        IO.File.Copy(data & "Pelviria.mdf", file, True)
+        IO.File.Copy(data & catalog & ".mdf", file, True)
     End Sub
 
     Private Shared Function Items(form As Form) As List(Of String)
@@ -96,7 +97,7 @@ Public Class RestorerTests
     Public Sub RestoreBringsBackTheLiveCatalogOfTheBackup()
         Dim folder = BackupFolder()
         Dim userId = RenreTo.dsUsers.AddNewUser("before.backup", "pw", Nothing, False)
-        BackUpLiveCatalog(folder & "Pelviria_Tue.bak")
+        BackUp("Pelviria", folder & "Pelviria_Tue.bak")
         Dim user = RenreTo.dsUsers.GetUserById(userId)
         user.UserName = "after.backup"
         RenreTo.dsUsers.UpdateUserDetails(user)
@@ -109,17 +110,25 @@ Public Class RestorerTests
     End Sub
 
     <Fact>
-    Public Sub DemoBackupGoesToTheDemoCatalog()
+    Public Sub DemoBackupGoesToTheDemoCatalogAndALiveBackupIsRefusedThere()
         Dim folder = BackupFolder()
-        Dim userId = RenreTo.dsUsers.AddNewUser("demo.user", "pw", Nothing, False)
-        BackUpLiveCatalog(folder & "PelviriaDemo_Wed.bak")
-        Dim form = OpenForm()
-        Restore(form, "PelviriaDemo_Wed.bak")
-        Assert.Equal({"Restore Success"}, messages.ToArray())
-
         ' The demo program holds this mutex, and RenreTo then connects to the demo catalog.
         Using demo As New Threading.Mutex(False, "PelviriaDemoMutex" & Process.GetCurrentProcess.Id)
             Assert.Contains("Catalog=PelviriaDemo;", RenreTo.Globals.GetConnString())
+            Dim userId = RenreTo.dsUsers.AddNewUser("demo.user", "pw", Nothing, False)
+            BackUp("PelviriaDemo", folder & "PelviriaDemo_Wed.bak")
+            BackUp("Pelviria", folder & "PelviriaDemo_Thu.bak")
+            Dim user = RenreTo.dsUsers.GetUserById(userId)
+            user.UserName = "demo.changed"
+            RenreTo.dsUsers.UpdateUserDetails(user)
+
+            ' The live catalog's logical files are not the demo's, so its backup is refused.
+            Restore(OpenForm(), "PelviriaDemo_Thu.bak")
+            Assert.Equal({"Restore Error"}, messages.ToArray())
+            Assert.Equal("demo.changed", RenreTo.dsUsers.GetUserById(userId).UserName)
+
+            Restore(OpenForm(), "PelviriaDemo_Wed.bak")
+            Assert.Equal({"Restore Error", "Restore Success"}, messages.ToArray())
             Assert.Equal("demo.user", RenreTo.dsUsers.GetUserById(userId).UserName)
         End Using
     End Sub

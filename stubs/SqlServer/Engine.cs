@@ -51,9 +51,7 @@ public static class Lexer
             char c = sql[i];
             if (char.IsWhiteSpace(c)) { i++; continue; }
             if (c == '-' && i + 1 < sql.Length && sql[i + 1] == '-') { while (i < sql.Length && sql[i] != '\n') i++; continue; }
-            if (c == '/' && i + 1 < sql.Length && sql[i + 1] == '*') { int e = sql.IndexOf("*/", i + 2); i = e < 0 ? sql.Length : e + 2; continue; }
             int start = i;
-            if ((c == 'N' || c == 'n') && i + 1 < sql.Length && sql[i + 1] == '\'') { i++; start = i; c = '\''; }
             if (c == '\'')
             {
                 var sb = new StringBuilder("'");
@@ -92,7 +90,12 @@ public static class Lexer
     public static string Join(IEnumerable<Token> tokens) => string.Join(" ", tokens.Select(t => t.Kind == 'q' ? "[" + t.Text + "]" : t.Text));
 }
 
-class ReturnException : Exception { public object Value; }
+/// <summary>An error with SQL Server's error number.</summary>
+public class SqlError : Exception
+{
+    public readonly int Number;
+    public SqlError(int number, string message) : base(message) => Number = number;
+}
 
 /// <summary>Server-wide state: the data folder, the configuration options, the stored procedures.</summary>
 public class Server
@@ -122,9 +125,10 @@ public class Session : IDisposable
     readonly string catalog;
     SqliteConnection db;
     int generation;
-    long rowCount;
     string lastSql;
-    static readonly string[] StatementStarts = { "BEGIN", "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "RETURN", "EXEC", "EXECUTE", "DECLARE", "IF" };
+    static readonly string[] StatementStarts = { "BEGIN", "SELECT", "INSERT", "UPDATE", "DELETE", "SET", "EXEC", "EXECUTE", "DECLARE", "IF" };
+    // The variable that holds SCOPE_IDENTITY() in each scope (a batch or a procedure call).
+    const string ScopeIdentity = "_scope_identity";
 
     public Session(Server server, string catalog) { this.server = server; this.catalog = catalog; }
 
@@ -146,12 +150,14 @@ public class Session : IDisposable
                     _ => Values.ToText(x),
                 })));
                 db.CreateFunction("YEAR", (string d) => d == null ? (long?)null : Values.ToDate(d).Year);
-                db.CreateFunction("DATEDIFF", (string part, string a, string b) => a == null || b == null ? (long?)null : part.ToLowerInvariant() switch
-                {
-                    "minute" or "mi" => (long)(Values.ToDate(b) - Values.ToDate(a)).TotalMinutes,
-                    _ => (long)(Values.ToDate(b).Date - Values.ToDate(a).Date).TotalDays,
-                });
+                db.CreateFunction("DATEDIFF", (string part, string a, string b) => part.ToLowerInvariant() is "minute" or "mi"
+                    ? a == null || b == null ? (long?)null : (long)(Values.ToDate(b) - Values.ToDate(a)).TotalMinutes
+                    : throw new SqlError(155, $"'{part}' is not a recognized datediff option."));
                 Run("CREATE TABLE IF NOT EXISTS __procs (name TEXT PRIMARY KEY COLLATE NOCASE, src TEXT)", null);
+                // The logical names of the catalog's data and log files, set when it is created;
+                // a backup (a copy of the file) carries them.
+                Run("CREATE TABLE IF NOT EXISTS __files (name TEXT, type TEXT)", null);
+                Run("INSERT INTO __files SELECT @v_name, 'D' UNION ALL SELECT @v_name || 'Log', 'L' WHERE NOT EXISTS (SELECT 1 FROM __files)", new() { ["name"] = catalog });
             }
             return db;
         }
@@ -201,11 +207,10 @@ public class Session : IDisposable
                 var pos = 0;
                 while (pos < tokens.Count) Exec(ParseStatement(tokens, ref pos), vars, resp);
             }
-            catch (ReturnException) { }
             catch (Exception e)
             {
                 Console.Error.WriteLine($"{e.Message} in: {lastSql ?? batch}");
-                resp.Error(e.Message); resp.Done(0, false); return;
+                resp.Error(e.Message, (e as SqlError)?.Number ?? 50000); resp.Done(0, false); return;
             }
         }
     }
@@ -225,36 +230,37 @@ public class Session : IDisposable
         }
         try
         {
-            var args = ps.Select(p => (p.Name.Length > 0 ? p.Name : null, p.Value)).ToList();
-            var (ret, scope) = CallProc(proc, args, resp);
+            // A parameter sent with the default-value flag is left to the procedure's default.
+            var args = ps.Where(p => !p.Default).Select(p => (p.Name.Length > 0 ? p.Name : null, p.Value)).ToList();
+            var scope = CallProc(proc, args, resp);
             for (int i = 0; i < ps.Count; i++)
                 if (ps[i].Output) resp.ReturnValue(i, ps[i], scope.GetValueOrDefault(ps[i].Name.TrimStart('@').ToLowerInvariant()));
-            resp.ReturnStatus(ret);
+            resp.ReturnStatus(0);
         }
         catch (Exception e)
         {
             Console.Error.WriteLine($"{proc}: {e.Message} in: {lastSql}");
-            resp.Error(e.Message, e.Message.StartsWith("Could not find") ? 2812 : 50000);
+            resp.Error(e.Message, (e as SqlError)?.Number ?? 50000);
         }
         resp.ProcDone();
     }
 
-    (int, Dictionary<string, object>) CallProc(string proc, List<(string Name, object Value)> args, IResponse resp)
+    Dictionary<string, object> CallProc(string proc, List<(string Name, object Value)> args, IResponse resp)
     {
         string src;
         using (var cmd = Command("SELECT src FROM __procs WHERE name = @v_n", new() { ["n"] = proc }))
             src = cmd.ExecuteScalar() as string;
-        if (src == null) throw new Exception($"Could not find stored procedure '{proc}'.");
+        if (src == null) throw new SqlError(2812, $"Could not find stored procedure '{proc}'.");
         var t = Lexer.Tokens(src);
         int p = 2;
         if (t.Count > p + 1 && t[p + 1].Text == ".") p += 2;
-        p++;
+        int name = p++;
         var scope = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
         int ordinal = 0;
         if (p < t.Count && t[p].Text == "(") p++;
         while (p < t.Count && t[p].Kind == 'v')
         {
-            string pname = t[p++].Text.TrimStart('@').ToLowerInvariant();
+            string declared = t[p].Text, pname = t[p++].Text.TrimStart('@').ToLowerInvariant();
             var type = new StringBuilder(t[p++].Text);
             if (p < t.Count && t[p].Text == "(") { while (t[p].Text != ")") type.Append(t[p++].Text); type.Append(t[p++].Text); }
             object value = null; bool supplied = false;
@@ -265,24 +271,18 @@ public class Session : IDisposable
             {
                 p++;
                 var def = t[p++];
-                if (def.Text == "-") def = new Token { Kind = 'n', Text = "-" + t[p++].Text };
                 if (!supplied) { value = def.Is("NULL") ? null : def.Kind == 's' ? def.Text[1..^1].Replace("''", "'") : def.Text; supplied = true; }
             }
             if (p < t.Count && (t[p].Is("OUTPUT") || t[p].Is("OUT"))) { p++; supplied = true; }
-            if (!supplied) throw new Exception($"Procedure or function '{proc}' expects parameter '@{pname}', which was not supplied.");
+            if (!supplied) throw new SqlError(201, $"Procedure or function '{t[name].Text}' expects parameter '{declared}', which was not supplied.");
             scope[pname] = Values.Coerce(value, type.ToString());
             ordinal++;
             if (p < t.Count && t[p].Text == ",") p++;
         }
         if (p < t.Count && t[p].Text == ")") p++;
         p++; // AS
-        int ret = 0;
-        try
-        {
-            while (p < t.Count) Exec(ParseStatement(t, ref p), scope, resp);
-        }
-        catch (ReturnException r) { ret = r.Value == null ? 0 : (int)Values.ToLong(r.Value); }
-        return (ret, scope);
+        while (p < t.Count) Exec(ParseStatement(t, ref p), scope, resp);
+        return scope;
     }
 
     // ---------------- parsing ----------------
@@ -354,10 +354,8 @@ public class Session : IDisposable
                 if (Truth(s.Tokens, vars)) Exec(s.Body[0], vars, resp);
                 else if (s.Else != null) Exec(s.Else, vars, resp);
                 return;
-            case "RETURN":
-                throw new ReturnException { Value = s.Tokens.Count > 1 ? Scalar(s.Tokens.Skip(1).ToList(), vars) : null };
             case "DECLARE":
-                Declare(s.Tokens, vars);
+                foreach (var v in s.Tokens.Where(x => x.Kind == 'v')) vars[v.Text.TrimStart('@').ToLowerInvariant()] = null;
                 return;
             case "SET":
                 if (s.Tokens.Count > 1 && s.Tokens[1].Kind == 'v')
@@ -395,41 +393,30 @@ public class Session : IDisposable
         }
         var sql = Translate(tokens, vars);
         using var cmd = Command(sql, vars);
-        if (s.Kind == "SELECT" || s.Kind == "WITH")
+        if (s.Kind == "SELECT")
         {
             using var r = cmd.ExecuteReader();
             var result = Read(r);
-            rowCount = result.Rows.Count;
             resp.Result(result);
-            resp.Done(rowCount, true);
+            resp.Done(result.Rows.Count, true);
         }
         else
         {
-            rowCount = cmd.ExecuteNonQuery();
+            long rowCount = cmd.ExecuteNonQuery();
+            if (s.Kind == "INSERT" && rowCount > 0) SetScopeIdentity(tokens, vars);
             if (s.Kind is "CREATE" or "DROP" or "ALTER") rowCount = -1;
             resp.Done(rowCount, false);
         }
     }
 
-    void Declare(List<Token> t, Dictionary<string, object> vars)
+    /// <summary>After an insert into a table with an identity column, SCOPE_IDENTITY() of this scope is its last value.</summary>
+    void SetScopeIdentity(List<Token> t, Dictionary<string, object> vars)
     {
-        int p = 1;
-        while (p < t.Count)
-        {
-            string name = t[p++].Text.TrimStart('@').ToLowerInvariant();
-            if (p < t.Count && t[p].Is("AS")) p++;
-            int d = 0; var expr = new List<Token>(); bool init = false;
-            while (p < t.Count && !(d == 0 && t[p].Text == ","))
-            {
-                if (t[p].Text == "(") d++;
-                if (t[p].Text == ")") d--;
-                if (d == 0 && t[p].Text == "=" && !init) { init = true; p++; continue; }
-                if (init) expr.Add(t[p]);
-                p++;
-            }
-            vars[name] = init ? Scalar(expr, vars) : null;
-            p++;
-        }
+        int p = t.FindIndex(x => x.Is("INTO")) + 1;
+        if (p + 1 < t.Count && t[p + 1].Text == ".") p += 2;
+        using var cmd = Command("SELECT last_insert_rowid() FROM sqlite_master WHERE type = 'table' AND name = @v_n COLLATE NOCASE AND sql LIKE '%AUTOINCREMENT%'", new() { ["n"] = t[p].Text });
+        var id = cmd.ExecuteScalar();
+        if (id != null) vars[ScopeIdentity] = id;
     }
 
     void SelectAssign(List<Token> t, Dictionary<string, object> vars)
@@ -451,19 +438,13 @@ public class Session : IDisposable
         }
         using var cmd = Command(Translate(select, vars), vars);
         using var r = cmd.ExecuteReader();
-        rowCount = 0;
         while (r.Read())
-        {
-            rowCount++;
             for (int i = 0; i < targets.Count; i++) vars[targets[i]] = r.IsDBNull(i) ? null : r.GetValue(i);
-        }
     }
 
     void ExecProc(List<Token> t, Dictionary<string, object> vars, IResponse resp)
     {
         int p = 1;
-        string retVar = null;
-        if (t[p].Kind == 'v' && t[p + 1].Text == "=") { retVar = t[p].Text.TrimStart('@').ToLowerInvariant(); p += 2; }
         var nameParts = new List<string>();
         while (p < t.Count && (t[p].Kind is 'w' or 'q' || t[p].Text == "."))
         {
@@ -472,20 +453,12 @@ public class Session : IDisposable
         }
         string proc = nameParts[^1].ToLowerInvariant();
         var args = new List<(string, object)>();
-        var outputs = new List<(string param, string variable)>();
         while (p < t.Count)
         {
-            string pname = null;
-            if (t[p].Kind == 'v' && p + 1 < t.Count && t[p + 1].Text == "=") { pname = t[p].Text; p += 2; }
             var expr = new List<Token>();
-            while (p < t.Count && t[p].Text != ",")
-            {
-                if (t[p].Is("OUTPUT") || t[p].Is("OUT")) { if (pname != null && expr.Count == 1) outputs.Add((pname, expr[0].Text)); }
-                else expr.Add(t[p]);
-                p++;
-            }
+            while (p < t.Count && t[p].Text != ",") expr.Add(t[p++]);
             p++;
-            args.Add((pname, Scalar(expr, vars)));
+            args.Add((null, Scalar(expr, vars)));
         }
         if (proc == "sp_configure")
         {
@@ -498,9 +471,7 @@ public class Session : IDisposable
             return;
         }
         if (proc == "xp_cmdshell") { CmdShell(Values.ToText(args[0].Item2), resp); return; }
-        var (ret, scope) = CallProc(proc, args, resp);
-        foreach (var (param, variable) in outputs) vars[variable.TrimStart('@').ToLowerInvariant()] = scope.GetValueOrDefault(param.TrimStart('@').ToLowerInvariant());
-        if (retVar != null) vars[retVar] = (long)ret;
+        CallProc(proc, args, resp);
     }
 
     void CmdShell(string command, IResponse resp)
@@ -534,15 +505,24 @@ public class Session : IDisposable
             using (var f = File.OpenRead(file)) valid = f.Read(header, 0, 16) == 16 && Encoding.ASCII.GetString(header) == "SQLite format 3\0";
         }
         if (!valid) throw new Exception($"Cannot open backup device '{file}'. Operating system error 2(The system cannot find the file specified.). RESTORE is terminating abnormally.");
+        var rs = new ResultSet { Names = { "LogicalName", "PhysicalName", "Type" }, Types = { SqlType.NVarChar, SqlType.NVarChar, SqlType.NVarChar } };
+        using (var backup = new SqliteConnection("Data Source=" + file + ";Mode=ReadOnly;Pooling=False"))
+        {
+            backup.Open();
+            using var cmd = backup.CreateCommand();
+            cmd.CommandText = "SELECT name, type FROM __files";
+            using var r = cmd.ExecuteReader();
+            while (r.Read()) rs.Rows.Add(new object[] { r.GetString(0), file, r.GetString(1) });
+        }
         if (t[1].Is("FILELISTONLY"))
         {
-            var rs = new ResultSet { Names = { "LogicalName", "PhysicalName", "Type" }, Types = { SqlType.NVarChar, SqlType.NVarChar, SqlType.NVarChar } };
-            var name = Path.GetFileNameWithoutExtension(file);
-            rs.Rows.Add(new object[] { name, file, "D" });
-            resp.Result(rs); resp.Done(1, true);
+            resp.Result(rs); resp.Done(rs.Rows.Count, true);
             return;
         }
         string target = t[2].Text;
+        for (int i = 0; i + 1 < t.Count; i++)
+            if (t[i].Is("MOVE") && !rs.Rows.Any(row => ((string)row[0]).Equals(t[i + 1].Text[1..^1], StringComparison.OrdinalIgnoreCase)))
+                throw new SqlError(3234, $"Logical file '{t[i + 1].Text[1..^1]}' is not part of database '{target}'. Use RESTORE FILELISTONLY to list the logical file names.");
         server.Invalidate(target);
         File.Copy(file, server.CatalogFile(target), true);
         resp.Done(0, false);
@@ -608,25 +588,16 @@ public class Session : IDisposable
     {
         var o = new List<string>();
         bool createTable = t.Count > 1 && t[0].Is("CREATE") && t[1].Is("TABLE");
-        string limit = null;
         for (int i = 0; i < t.Count; i++)
         {
             var k = t[i];
             if ((k.Is("dbo") || k.Is("master")) && i + 1 < t.Count && t[i + 1].Text == ".") { i++; continue; }
             if (k.Kind == 'o' && k.Text == "." && i + 1 < t.Count && t[i + 1].Is("dbo")) { i++; continue; }
-            if (k.Is("TOP") && i > 0 && (t[i - 1].Is("SELECT") || t[i - 1].Is("DISTINCT")))
-            {
-                if (t[i + 1].Text == "(") { limit = t[i + 2].Text; i += 3; } else limit = t[++i].Text;
-                if (limit.StartsWith("@")) limit = "@v_" + limit[1..].ToLowerInvariant();
-                continue;
-            }
             if (k.Kind == 'v')
             {
                 if (k.Text.StartsWith("@@"))
                 {
-                    if (k.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase)) o.Add("last_insert_rowid()");
-                    else if (k.Text.Equals("@@ROWCOUNT", StringComparison.OrdinalIgnoreCase)) o.Add(rowCount.ToString());
-                    else o.Add("NULL");
+                    o.Add(k.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) ? "last_insert_rowid()" : "NULL");
                     continue;
                 }
                 o.Add("@v_" + k.Text[1..].ToLowerInvariant());
@@ -637,7 +608,7 @@ public class Session : IDisposable
             {
                 string u = k.Text.ToUpperInvariant();
                 bool call = i + 1 < t.Count && t[i + 1].Text == "(";
-                if (u == "SCOPE_IDENTITY" && call) { o.Add("last_insert_rowid()"); i += 2; continue; }
+                if (u == "SCOPE_IDENTITY" && call) { o.Add("@v_" + ScopeIdentity); i += 2; continue; }
                 if (u == "GETDATE" && call) { o.Add("strftime('%Y-%m-%d %H:%M:%f','now','localtime')"); i += 2; continue; }
                 if (u == "ISNULL" && call) { o.Add("IFNULL"); continue; }
                 if (u == "DATEDIFF" && call) { o.Add(u); o.Add("("); o.Add("'" + t[i + 2].Text + "'"); i += 2; continue; }
@@ -659,8 +630,6 @@ public class Session : IDisposable
             }
             o.Add(k.Text);
         }
-        var sql = string.Join(" ", o);
-        if (limit != null) sql += " LIMIT " + limit;
-        return sql;
+        return string.Join(" ", o);
     }
 }

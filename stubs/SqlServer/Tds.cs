@@ -20,7 +20,7 @@ public enum SqlType { Int, BigInt, Bit, Float, Money, DateTime, NVarChar }
 public class Param
 {
     public string Name;
-    public bool Output;
+    public bool Output, Default;
     public object Value;
     public byte[] TypeInfo;
     public byte TypeId;
@@ -69,7 +69,6 @@ public class TdsSession : IResponse
                     case 0x01: inRpc = false; Batch(data); break;
                     case 0x03: inRpc = true; Rpc(data); break;
                     case 0x0E: Transaction(data); break;
-                    case 0x06: WriteDone(0xFD, 0x20, 0, 0); break;
                     default: Error("Unsupported TDS message " + type); Done(0, false); break;
                 }
                 if (type != 0x12)
@@ -166,6 +165,12 @@ public class TdsSession : IResponse
         packetSize = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(d, 8)));
         string database = LoginString(d, 68);
         if (database.Length == 0) database = "master";
+        if (!database.Equals("master", StringComparison.OrdinalIgnoreCase) && !File.Exists(server.CatalogFile(database)))
+        {
+            Error($"Cannot open database \"{database}\" requested by the login. The login failed.", 4060);
+            WriteDone(0xFD, 0, 0, 0);
+            return;
+        }
         session = new Session(server, database);
         EnvChange(1, database, "master");
         // collation
@@ -238,7 +243,8 @@ public class TdsSession : IResponse
         var prm = new Param();
         int nl = d[p++];
         prm.Name = Encoding.Unicode.GetString(d, p, nl * 2); p += nl * 2;
-        prm.Output = (d[p++] & 0x01) != 0;
+        prm.Output = (d[p] & 0x01) != 0;
+        prm.Default = (d[p++] & 0x02) != 0;
         int typeStart = p;
         byte t = d[p++];
         prm.TypeId = t;
@@ -279,16 +285,12 @@ public class TdsSession : IResponse
                 p += len;
                 break;
             }
-            case 0xE7: case 0xA7: case 0xEF: case 0xAF: case 0xA5: case 0xAD: // n/varchar, n/char, varbinary, binary
+            case 0xE7: case 0xA7: // nvarchar, varchar
             {
-                int max = BitConverter.ToUInt16(d, p); p += 2;
-                bool text = t != 0xA5 && t != 0xAD;
-                if (text) p += 5;
+                p += 2 + 5;
                 prm.TypeInfo = d[typeStart..p];
-                byte[] bytes;
-                if (max == 0xFFFF) bytes = ReadPlp(d, ref p);
-                else { int len = BitConverter.ToUInt16(d, p); p += 2; bytes = len == 0xFFFF ? null : d[p..(p + len)]; if (bytes != null) p += len; }
-                prm.Value = bytes == null ? null : !text ? bytes : (t == 0xE7 || t == 0xEF) ? Encoding.Unicode.GetString(bytes) : Encoding.Latin1.GetString(bytes);
+                int len = BitConverter.ToUInt16(d, p); p += 2;
+                if (len != 0xFFFF) { prm.Value = t == 0xE7 ? Encoding.Unicode.GetString(d, p, len) : Encoding.Latin1.GetString(d, p, len); p += len; }
                 break;
             }
             case 0x63: case 0x23: // ntext, text
@@ -303,20 +305,6 @@ public class TdsSession : IResponse
                 throw new InvalidDataException("Unsupported parameter type 0x" + t.ToString("X2"));
         }
         return prm;
-    }
-
-    static byte[] ReadPlp(byte[] d, ref int p)
-    {
-        ulong total = BitConverter.ToUInt64(d, p); p += 8;
-        if (total == ulong.MaxValue) return null;
-        var ms = new MemoryStream();
-        while (true)
-        {
-            int chunk = BitConverter.ToInt32(d, p); p += 4;
-            if (chunk == 0) break;
-            ms.Write(d, p, chunk); p += chunk;
-        }
-        return ms.ToArray();
     }
 
     // ---- IResponse ----
