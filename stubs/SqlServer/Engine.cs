@@ -157,7 +157,7 @@ public class Session : IDisposable
                 // The logical names of the catalog's data and log files, set when it is created;
                 // a backup (a copy of the file) carries them.
                 Run("CREATE TABLE IF NOT EXISTS __files (name TEXT, type TEXT)", null);
-                Run("INSERT INTO __files SELECT @v_name, 'D' UNION ALL SELECT @v_name || 'Log', 'L' WHERE NOT EXISTS (SELECT 1 FROM __files)", new() { ["name"] = catalog });
+                Run("INSERT INTO __files SELECT * FROM (SELECT @v_name, 'D' UNION ALL SELECT @v_name || 'Log', 'L') WHERE NOT EXISTS (SELECT 1 FROM __files)", new() { ["name"] = catalog });
             }
             return db;
         }
