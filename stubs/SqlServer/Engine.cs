@@ -194,6 +194,7 @@ public class Session : IDisposable
         {
             var tokens = Lexer.Tokens(batch);
             if (tokens.Count == 0) continue;
+            lastSql = null;
             try
             {
                 if (tokens[0].Is("CREATE") && tokens.Count > 1 && (tokens[1].Is("PROCEDURE") || tokens[1].Is("PROC")))
