@@ -118,11 +118,12 @@ Public Class Config
 				' This reads only the registry and never falls back to the database. If the key is
 				' missing, Key is Nothing and the resulting exception is rewrapped below. A
 				' missing value adds an empty segment.
-				Dim Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
+				Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
 				' For example, ServerName SRV1, DatabaseName Shop, Username u and Password p give
 				' "Data Source=SRV1;Initial Catalog=Shop;User ID=u;Password=p".
 				Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & Key.GetValue("DatabaseName") & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
+				End Using
 			Catch ex As Exception
 				Throw New Exception("Could not get PelviriaConnectionString() from registry - " & ex.Message)
 			End Try
@@ -132,11 +133,12 @@ Public Class Config
 	Public ReadOnly Property PelviriaDemoConnectionString() As String
 		Get
 			Try
-				Dim Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
+				Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
 				' Server and credentials are the same as the live connection; only the catalog is
 				' fixed to PelviriaDemo.
 				Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & "PelviriaDemo" & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
+				End Using
 			Catch ex As Exception
 				Throw New Exception("Could not get PelviriaConnectionString() from registry - " & ex.Message)
 			End Try
@@ -792,7 +794,7 @@ Public Class Config
 	Private Function GetConfigValue(ByVal Mnemonic As String) As String
 		' First look in the registry
 		Try
-			Dim Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
+			Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
 			' Any value present in the registry is returned, including an empty string, which then
 			' hides the database value. Only an absent value falls through to the database.
@@ -802,6 +804,7 @@ Public Class Config
 					Return StrRegKeyValue
 				End If
 			End If
+			End Using
 		Catch ex As Exception
 			' A registry read failure stops the lookup here rather than falling back to the
 			' database.
