@@ -134,6 +134,7 @@ Public Class Customers
         conn.ConnectionString = Globals.GetConnString()
         daCustomer.SelectCommand.Parameters("@CustomerId").Value = CustomerId
         ' Every call fills the same DsCustomer1 instance, so all callers share it.
+        DsCustomer1.Clear()
         daCustomer.Fill(DsCustomer1)
         Return DsCustomer1
     End Function
@@ -174,6 +175,7 @@ Public Class Customers
             ' The parameter is VarChar sized 20, so a longer search term is cut to 20 characters
             ' before it is sent.
             daGetCustomersBrief.SelectCommand.Parameters("@SearchTerm").Value = SearchTerm
+            DsGetCustomersBrief1.Clear()
             daGetCustomersBrief.Fill(DsGetCustomersBrief1)
             Return DsGetCustomersBrief1
         Catch ex As Exception
@@ -193,6 +195,7 @@ Public Class Customers
             daCustomer.SelectCommand.Parameters("@CustomerId").Value = CustomerId
 
             'fill dataset with results
+            DsCustomer1.Clear()
             daCustomer.Fill(DsCustomer1)
 
             'Return customer record 
