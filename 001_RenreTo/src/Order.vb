@@ -424,6 +424,7 @@ Public Class Order
             ' an explicit Close.
             conn.ConnectionString = GetConnString()
             daGetOrderElementsBrief.SelectCommand.Parameters("@OrderNo").Value = OrderNo
+            DsGetOrderElementsBrief1.Clear()
             daGetOrderElementsBrief.Fill(DsGetOrderElementsBrief1, "GetOrderElementsBrief")
             Return DsGetOrderElementsBrief1
         Catch err As Exception
@@ -438,8 +439,8 @@ Public Class Order
             conn.ConnectionString = GetConnString()
             daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
             daOrder.Fill(DsOrder1)
-            ' Throws if the order number is not found, because Rows(0) does not exist then.
-            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Rows(0), dsOrder.GetOrderRow)
+            ' Throws if the order number is not found, because Select returns no row then.
+            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Select("OrderNo = " & CStr(OrderNo))(0), dsOrder.GetOrderRow)
             OrderRow.CustomerNo = CustomerId
             daOrder.Update(DsOrder1)
         Catch err As Exception
@@ -538,7 +539,7 @@ Public Class Order
             OrderRow.Invoiced = False
             OrderRow.Paid = False
             OrderRow.Comments = "Copy of " + CStr(SourceOrderNo)
-            OrderRow.CustomerNo = GetOrderCustomerNo(OrderNo)
+            OrderRow.CustomerNo = GetOrderCustomerNo(SourceOrderNo)
             DsOrder1.GetOrder.Rows.Add(OrderRow)
             daOrder.Update(DsOrder1)
             ' The lines below are attached to this number, so the order row must be inserted
@@ -621,10 +622,13 @@ Public Class Order
             ChangedDs.WriteXml(Console.Out)
             ' Only the first changed row is checked. A DBNull in column 7, or a value matching
             ' "#12:00:00 AM#", is written to the database as NULL.
-            If (ChangedDs.Tables(0).Rows(0).Item(7) Is System.DBNull.Value) OrElse (ChangedDs.Tables(0).Rows(0).Item(7) = "#12:00:00 AM#") Then
+            If (ChangedDs.Tables(0).Rows(0).RowState <> DataRowState.Deleted) AndAlso ((ChangedDs.Tables(0).Rows(0).Item(7) Is System.DBNull.Value) OrElse (ChangedDs.Tables(0).Rows(0).Item(7) = "#12:00:00 AM#")) Then
                 ChangedDs.Tables(0).Rows(0).Item(7) = DBNull.Value
             End If
             daOrder.Update(ChangedDs)
+            OrderDataSet.AcceptChanges()
+            ' A save of deleted rows alone leaves no row to read the number from.
+            If ChangedDs.GetOrder.Count = 0 Then Return Me.OrderNo
             Dim OrderRow As dsOrder.GetOrderRow = CType(ChangedDs.GetOrder.Rows(0), dsOrder.GetOrderRow)
             Me.OrderNo = OrderRow.OrderNo
             ' If the insert did not leave an OrderNo on the row, the number is read back from the
@@ -657,6 +661,7 @@ Public Class Order
             Next
             ChangedDs.WriteXml(Console.Out)
             daOrderElements.Update(ChangedDs)
+            ElementsDataSet.AcceptChanges()
         End If
     End Sub
 
@@ -845,7 +850,7 @@ Public Class Order
             conn.ConnectionString = GetConnString()
             daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
             daOrder.Fill(DsOrder1)
-            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Rows(0), dsOrder.GetOrderRow)
+            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Select("OrderNo = " & CStr(OrderNo))(0), dsOrder.GetOrderRow)
             Return OrderRow.CustomerNo
         Catch err As Exception
             Throw err
@@ -998,7 +1003,7 @@ Public Class Order
             conn.ConnectionString = GetConnString()
             daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
             daOrder.Fill(DsOrder1)
-            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Rows(0), dsOrder.GetOrderRow)
+            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Select("OrderNo = " & CStr(OrderNo))(0), dsOrder.GetOrderRow)
             ' The invoice date is set only the first time an order is closed. Closing it again
             ' keeps the original invoice date but overwrites DatePaid.
             If OrderRow.IsDateInvoicedNull Then
@@ -1033,7 +1038,7 @@ Public Class Order
             conn.ConnectionString = GetConnString()
             daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
             daOrder.Fill(DsOrder1)
-            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Rows(0), dsOrder.GetOrderRow)
+            Dim OrderRow As dsOrder.GetOrderRow = CType(DsOrder1.GetOrder.Select("OrderNo = " & CStr(OrderNo))(0), dsOrder.GetOrderRow)
             If OrderRow.IsDateInvoicedNull Then
                 OrderRow.Invoiced = True
                 OrderRow.DateInvoiced = Now.ToShortDateString
