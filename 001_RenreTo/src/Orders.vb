@@ -284,6 +284,7 @@ Public Class Orders
             Return Me.daGetOrders.SelectCommand.ExecuteReader(CommandBehavior.CloseConnection)
 
         Catch ex As Exception
+            conn.Close()
             Throw ex
         Finally
         End Try
@@ -305,8 +306,9 @@ Public Class Orders
         Try
             conn.ConnectionString = GetConnString()
             Me.daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
-            ' The table is not cleared before Fill, so rows from earlier calls stay in it. Rows(0)
+            ' The table is cleared before Fill, so rows from earlier calls do not stay in it. Rows(0)
             ' is the first row in that shared table, and it throws when the table is empty.
+            Me.DsOrder1.GetOrder.Clear()
             Me.daOrder.Fill(Me.DsOrder1.GetOrder)
             Return Me.DsOrder1.GetOrder.Rows(0)
 
@@ -323,6 +325,7 @@ Public Class Orders
         Try
             conn.ConnectionString = GetConnString()
             Me.daOrder.SelectCommand.Parameters("@OrderNo").Value = OrderNo
+            Me.DsOrder1.GetOrder.Clear()
             Me.daOrder.Fill(Me.DsOrder1.GetOrder)
             Dim OrderRow As RenreTo.dsOrder.GetOrderRow = Me.DsOrder1.GetOrder.Rows(0)
             OrderRow.CustomerNo = CustomerId
@@ -347,10 +350,11 @@ Public Class Orders
 
             'Populate the dataset
             Me.daGetOrderElementComments.SelectCommand.Parameters("@ItemId").Value = OrderDetailsId
+            Me.DsGetOrderElementComments1.Clear()
             Me.daGetOrderElementComments.Fill(Me.DsGetOrderElementComments1)
 
-            ' Rows(0) throws when the procedure returns no row. The dataset is not cleared between
-            ' calls either.
+            ' Rows(0) throws when the procedure returns no row. The dataset is cleared before each
+            ' fill.
             Dim OrderRow As dsGetOrderElementComments.GetOrderElementCommentRow = Me.DsGetOrderElementComments1.GetOrderElementComment.Rows(0)
             ' A NULL comment comes back as an empty string, never Nothing.
             If OrderRow.IsCOMMENTSNull() Then
