@@ -107,6 +107,7 @@ Public Class Security
             sqlrd = cmd.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
             Return sqlrd
         Catch ex As Exception
+            cn.Close()
             Throw ex
         Finally
         End Try
