@@ -524,9 +524,8 @@ Public Class Stock
         ' The parameter is VarChar of size 1, so only the first character of Discontinued is sent.
         ' ItemType and SubItemType are likewise cut to 10 characters.
         Me.daGetStockItemsByType.SelectCommand.Parameters("@ViewDiscontinued").Value = Discontinued
-        ' Closing this reader does not close Me.conn; it stays open until another method closes
-        ' it.
-        Return Me.daGetStockItemsByType.SelectCommand.ExecuteReader()
+        ' Closing this reader also closes Me.conn.
+        Return Me.daGetStockItemsByType.SelectCommand.ExecuteReader(CommandBehavior.CloseConnection)
 
     End Function
 
@@ -582,6 +581,7 @@ Public Class Stock
 
             ' Any failure, including a DBNull result, returns 0, which callers cannot tell apart
             ' from a real stock level of zero.
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -606,6 +606,7 @@ Public Class Stock
         Catch ex As Exception
 
             ' As with the other counts, a failure is reported as 0.
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -629,6 +630,7 @@ Public Class Stock
 
         Catch ex As Exception
 
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -652,6 +654,7 @@ Public Class Stock
 
         Catch ex As Exception
 
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -675,6 +678,7 @@ Public Class Stock
 
         Catch ex As Exception
 
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -698,6 +702,7 @@ Public Class Stock
 
         Catch ex As Exception
 
+            Me.conn.Close()
             Return 0
 
         End Try
@@ -712,12 +717,16 @@ Public Class Stock
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@SKU", SKU)
         Globals.OpenConn(Me.conn)
-        ' A missing row gives Nothing, which CDec turns into 0. There is no Try here, so database
+        ' A missing row gives Nothing, which CDec turns into 0. There is no Catch here, so database
         ' errors reach the caller.
-        Dim BuyPrice As Decimal = CDec(cmd.ExecuteScalar())
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Dim BuyPrice As Decimal
+        Try
+            BuyPrice = CDec(cmd.ExecuteScalar())
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
         Return BuyPrice
 
     End Function
@@ -730,10 +739,14 @@ Public Class Stock
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@SKU", SKU)
         Globals.OpenConn(Me.conn)
-        Dim SellPrice As Decimal = CDec(cmd.ExecuteScalar())
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Dim SellPrice As Decimal
+        Try
+            SellPrice = CDec(cmd.ExecuteScalar())
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
         Return SellPrice
 
     End Function
@@ -747,10 +760,14 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@SKU", SKU)
         Globals.OpenConn(Me.conn)
         ' As with the price lookups, a missing row converts to False.
-        Dim Discontinued As Boolean = CBool(cmd.ExecuteScalar())
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Dim Discontinued As Boolean
+        Try
+            Discontinued = CBool(cmd.ExecuteScalar())
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
         Return Discontinued
 
     End Function
@@ -769,10 +786,13 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@SKU", SKU)
         cmd.Parameters.AddWithValue("@StockLevel", StockLevel)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -799,6 +819,7 @@ Public Class Stock
             ' ConnectionString can only be changed while the connection is closed, or an
             ' InvalidOperationException is thrown. After this, Me.conn uses Globals.GetConnString
             ' instead of the app setting read in InitializeComponent.
+            Me.conn.Close()
             Me.conn.ConnectionString = Globals.GetConnString
             Me.DsProductBrief1.Clear()
             ' SearchTerm is sent as VarChar(20), so longer terms are cut to their first 20
@@ -829,10 +850,13 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@ID", ItemTypesName_Id)
         cmd.Parameters.AddWithValue("@TYPE", NewItemTypesName)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -846,10 +870,13 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@SUB_ID", SubItemTypesName_Id)
         cmd.Parameters.AddWithValue("@SUB_TYPE", NewSubItemTypesName)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -861,10 +888,13 @@ Public Class Stock
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@ITEM_NAME", AddItemTypeName)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -878,10 +908,13 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@ITEM_NAME", AddSubItemTypeName)
         cmd.Parameters.AddWithValue("@PARENT_ID", SubItemParentId)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -893,10 +926,13 @@ Public Class Stock
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@ID", Id)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -908,10 +944,13 @@ Public Class Stock
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Parameters.AddWithValue("@ID", Id)
         Globals.OpenConn(Me.conn)
-        cmd.ExecuteNonQuery()
-        If Me.conn.State <> ConnectionState.Closed Then
-            Me.conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Me.conn.State <> ConnectionState.Closed Then
+                Me.conn.Close()
+            End If
+        End Try
 
     End Sub
 
@@ -929,8 +968,8 @@ Public Class Stock
         cmd.Parameters.AddWithValue("@SubItemType", SubItemType)
         cmd.Parameters.AddWithValue("@ViewDiscontinued", Discontinued)
         Globals.OpenConn(Me.conn)
-        ' As with GetStockItemsByType, closing the reader leaves Me.conn open.
-        Return cmd.ExecuteReader()
+        ' As with GetStockItemsByType, closing the reader also closes Me.conn.
+        Return cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
     End Function
 
