@@ -192,6 +192,7 @@ Public Class Suppliers
       conn.ConnectionString = GetConnString()
       OpenConn(conn)
 
+      Me.daSuppliers.SelectCommand.Parameters("@SearchString").Value = String.Empty
       Me.daSuppliers.Fill(ds.VENDORS)
 
     Catch ex As Exception
