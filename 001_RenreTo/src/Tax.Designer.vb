@@ -314,7 +314,7 @@ Partial Public Class Tax
             Return taxTableAdapter.GetTaxRateByTaxCode(TaxCode)
 
         Catch ex As Exception
-            Return 0.00
+            Throw
         Finally
             cn.Close()
         End Try
@@ -382,6 +382,7 @@ Partial Public Class Tax
             taxTableAdapter.Fill(ds)
 
         Catch ex As Exception
+            Throw
         Finally
             cn.Close()
         End Try
@@ -397,6 +398,7 @@ Partial Public Class Tax
             taxTableAdapter.Fill(ds)
 
         Catch ex As Exception
+            Throw
         Finally
             cn.Close()
         End Try
