@@ -293,7 +293,11 @@ Public Class dsCustomer
         Try 
             Dim _dsCustomerTableAdapters_GetCustomerByIdTableAdapter As Global.RenreTo.dsCustomerTableAdapters.GetCustomerByIdTableAdapter = New Global.RenreTo.dsCustomerTableAdapters.GetCustomerByIdTableAdapter
             _dsCustomerTableAdapters_GetCustomerByIdTableAdapter.Connection = cn
-            Return CType(_dsCustomerTableAdapters_GetCustomerByIdTableAdapter.GetDataBy1(CustomerNo).Rows(0),GetCustomerByIdRow)
+            Dim tbl As Global.System.Data.DataTable = _dsCustomerTableAdapters_GetCustomerByIdTableAdapter.GetDataBy1(CustomerNo)
+            If (tbl.Rows.Count = 0) Then
+                Return Nothing
+            End If
+            Return CType(tbl.Rows(0),GetCustomerByIdRow)
         Catch e As Global.System.Exception
             Throw e
         Finally
