@@ -356,8 +356,8 @@ Namespace dsOrdersTableAdapters
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
             Dim workConnOpened As Boolean = false
-            If ((workConnection.State And System.Data.ConnectionState.Closed)  _
-                        = System.Data.ConnectionState.Closed) Then
+            If ((workConnection.State And System.Data.ConnectionState.Open)  _
+                        <> System.Data.ConnectionState.Open) Then
                 workConnection.Open
                 workConnOpened = true
             End If
