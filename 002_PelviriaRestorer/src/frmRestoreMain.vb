@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 Public Class frmRestoreMain
 
     Private Cfg As New RenreTo.Config
+    Private restoring As Boolean = False
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PopulateListView()
     End Sub
@@ -53,13 +54,14 @@ Public Class frmRestoreMain
                 Loop
 
             Catch ex As Exception
+                MessageBox.Show("Could not get list of backup files - " & ex.Message, "Get Backup List Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 backupConnection.Close()
             End Try
 
             ' These undo the settings above in reverse order, turning xp_cmdshell off while
-            ' advanced options are still visible. The inner Catch swallows listing errors, so this
-            ' runs even when the listing fails.
+            ' advanced options are still visible. The inner Catch reports listing errors without
+            ' rethrowing, so this runs even when the listing fails.
             ExecuteSQL("EXEC master.dbo.sp_configure 'xp_cmdshell', 0")
             ExecuteSQL("RECONFIGURE")
             ExecuteSQL("EXEC master.dbo.sp_configure 'show advanced options', 0")
@@ -97,6 +99,7 @@ Public Class frmRestoreMain
         Dim backupCmd As New SqlCommand()
         Dim databaseName As String
         Dim dbLogName As String
+        Dim restored As Boolean = False
 
         backupConnection.ConnectionString = "Data Source=" & Cfg.DatabaseServerName & ";Initial Catalog=master;User ID=" & Cfg.DatabaseUsername & ";Password=" & Cfg.DatabasePassword
         backupCmd.Connection = backupConnection
@@ -155,6 +158,7 @@ Public Class frmRestoreMain
             ' The MOVE clauses only match if the backup's logical file names equal databaseName
             ' and dbLogName. The files are placed in the server's data directory.
             backupCmd.CommandText = "RESTORE DATABASE " & databaseName & " FROM DISK = '" & Replace(GetDatabaseBackupDirectory() & Me.ListView1.SelectedItems(0).Text, "'", "''") & "' With Move '" & databaseName & "' TO '" & Replace(GetDatabaseDataDirectory(), "'", "''") & databaseName & ".mdf', Move '" & dbLogName & "' TO '" & Replace(GetDatabaseDataDirectory(), "'", "''") & dbLogName & ".ldf'"
+            backupCmd.CommandTimeout = 0
             If backupCmd.Connection.State = ConnectionState.Closed Then
                 backupCmd.Connection.Open()
             End If
@@ -164,6 +168,7 @@ Public Class frmRestoreMain
             ProgressBar1.Value = 80
             Application.DoEvents()
 
+            restored = True
             Return True
 
         Catch ex As Exception
@@ -173,12 +178,19 @@ Public Class frmRestoreMain
         Finally
             ' This runs after success and failure alike, so the database leaves single-user mode
             ' either way.
-            backupCmd.CommandText = "ALTER DATABASE " & databaseName & " SET MULTI_USER"
-            If backupCmd.Connection.State = ConnectionState.Closed Then
-                backupCmd.Connection.Open()
+            Try
+                backupCmd.CommandText = "ALTER DATABASE " & databaseName & " SET MULTI_USER"
+                If backupCmd.Connection.State = ConnectionState.Closed Then
+                    backupCmd.Connection.Open()
+                End If
+                backupCmd.ExecuteNonQuery()
+            Catch ex As Exception
+                restored = False
+                lblStatus.Text = "Error: " & ex.Message
+            End Try
+            If restored Then
+                lblStatus.Text = "Restore complete."
             End If
-            backupCmd.ExecuteNonQuery()
-            lblStatus.Text = "Restore complete."
             ProgressBar1.Value = 100
 
             Application.DoEvents()
@@ -234,6 +246,8 @@ Public Class frmRestoreMain
     End Function
 
     Private Sub btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
+        If restoring Then Exit Sub
+        restoring = True
         If Restore() Then
             lblStatus.Text = "Pelviria database successfully restored."
             Application.DoEvents()
@@ -248,6 +262,7 @@ Public Class frmRestoreMain
             btnCancel.Text = "&Close"
             MessageBox.Show("There was an error whilst attempting to restore your Pelviria database. Pelviria has not been restored.", "Restore Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
+        restoring = False
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
