@@ -28,6 +28,19 @@ Public Class CustomersTests
         customers.UpdateCustomers(ds)
         Assert.Equal("Dover", New Customers().GetCustomer(id).Town)
 
+        ' The typed adapter saves the contact telephone, contact fax and job title to their own columns.
+        Dim adapter As New dsCustomerTableAdapters.GetCustomerByIdTableAdapter
+        adapter.Connection = New SqlClient.SqlConnection(Globals.GetConnString())
+        Dim table = adapter.GetData(id)
+        table(0).TEL_NO = "01233 100"
+        table(0).CONTACT_TEL = "01233 200"
+        table(0).CONTACT_FAX = "01233 300"
+        table(0).Title = "Ms"
+        table(0).JOB_TITLE = "Buyer"
+        adapter.Update(table)
+        Dim saved = New Customers().GetCustomer(id)
+        Assert.Equal({"01233 200", "01233 300", "Buyer"}, {saved.CONTACT_TEL, saved.CONTACT_FAX, saved.JOB_TITLE})
+
         Dim brief = customers.GetCustomersBrief("Lee Bikes")
         Assert.Equal("Ann Lee", brief.GetCustomersBrief.Select("CustomerId = " & id)(0)("FullName"))
 
@@ -37,6 +50,7 @@ Public Class CustomersTests
         Assert.ThrowsAny(Of Exception)(Function() New Customers().GetCustomer(id))
 
         Dim other = AddCustomer("Bob", "Stone", Nothing, "Deal")
+        Assert.Equal("Bob Stone", customers.GetCustomerName(other))
         dsCustomer.DeleteCustomer(other)
         Assert.ThrowsAny(Of Exception)(Function() New Customers().GetCustomerName(other))
     End Sub

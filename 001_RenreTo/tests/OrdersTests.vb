@@ -78,6 +78,11 @@ Public Class OrdersTests
         ' Delivered lines are not knocked off twice.
         order.ChangeStockStatus(orderNo)
         Assert.Equal(7, New Stock().GetStockLevel(a))
+
+        ' An instance that holds another order closes the order it is given.
+        Dim shopSale = New Order().RaiseOrder(dsUsers.GetAdminUserId())
+        closed.ClosePosOrder(shopSale)
+        Assert.True(New Order(shopSale).Paid)
     End Sub
 
     <Fact>
@@ -97,6 +102,9 @@ Public Class OrdersTests
         Dim copy As New Order(original)
         Assert.Equal("Copy of " & orderNo, copy.Comments)
         Assert.Equal(customerId, New Order().GetOrderCustomerNo(original))
+        ' An instance that holds another order copies the source order's customer.
+        Dim shopSale = New Order().RaiseOrder(dsUsers.GetAdminUserId())
+        Assert.Equal(customerId, New Order().GetOrderCustomerNo(New Order(shopSale).CopyOrder(orderNo, True)))
         Assert.Equal(CInt(New Config().SysDefaultQuoteInProgressStatus), copy.GetDataset().GetOrder(0).StatusId)
         ' A copy is raised by nobody: the brief search lists it with an empty user name.
         Dim brief = New Order().FindOrdersBrief("Source").GetOrdersBrief1
@@ -116,6 +124,8 @@ Public Class OrdersTests
         order.FillDataSet(header)
         header.GetOrder(0).Comments = "Changed header"
         Assert.Equal(orderNo, order.UpdateDataset(header))
+        ' The saved rows are no longer pending: a second save writes nothing.
+        Assert.Equal(0, order.UpdateDataset(header))
         Assert.Equal("Changed header", New Order(orderNo).Comments)
 
         Dim lines = order.GetOrderElements()
@@ -133,6 +143,8 @@ Public Class OrdersTests
         row.TaxId = New Tax().GetTaxIdByTaxCode("Z")
         row.ElementStatus = "Ordered"
         lineDs.GetOrderElementsByOrderNo.AddGetOrderElementsByOrderNoRow(row)
+        order.UpdateDataset(lineDs)
+        Assert.Equal(200D, order.GetOrderSubTotal(orderNo))
         order.UpdateDataset(lineDs)
         Assert.Equal(200D, order.GetOrderSubTotal(orderNo))
 
@@ -177,6 +189,7 @@ Public Class OrdersTests
 
         Assert.Equal(copyId, orders.GetOrder(paid).GetDataset().GetOrder(0).CustomerNo)
         Assert.Equal("Testcase", orders.GetOrderByNumberDr(unpaid).Surname)
+        Assert.Equal(paid, orders.GetOrderByNumberDr(paid).OrderNo)
         Dim reader = orders.GetSingleOrder(unpaid)
         Assert.True(reader.Read())
         Assert.Equal("Filter Works", reader("Company"))

@@ -156,6 +156,8 @@ Public Class StockTests
         Assert.Single(prices)
         Assert.Equal(40D, CDec(prices(0)))
         Assert.Empty(Read(stock.GetStockItemsByKeyword("no such tyre", "", "", "1"), "STOCK_CODE"))
+        ' Closing a list's reader closes the connection, so a brief search can follow.
+        Assert.Single(stock.GetBriefDataset("700x25").GetProductBrief1)
 
         Dim manufacturersBefore = stock.GetManufacturerCount()
         Dim man As New dsManufacturers

@@ -22,10 +22,17 @@ Public Class SuppliersManufacturersTests
         Dim none As New dsSuppliers
         suppliers.GetSuppliersBySearchString(none, "no such supplier")
         Assert.Empty(none.VENDORS)
+        Dim listed As New dsSuppliers
+        suppliers.GetSuppliers(listed)
+        Assert.Single(listed.VENDORS.Select("VENDOR_ID = " & id))
 
         Dim adapter As New dsSuppliersTableAdapters.VENDORSTableAdapter
         OrdersTests.Connect(adapter, New SqlClient.SqlConnection(Globals.GetConnString()))
         Assert.Single(adapter.GetDataBy("Acme").Select("VENDOR_ID = " & id))
+        Dim vendors = adapter.GetDataBy("Acme")
+        vendors.FindByVENDOR_ID(id).TOWN = "Royal Tunbridge Wells"
+        adapter.Update(vendors)
+        Assert.Equal("Royal Tunbridge Wells", adapter.GetDataBy("Acme").FindByVENDOR_ID(id).TOWN)
         suppliers.DeleteSuppliers(id)
         Dim all As New dsSuppliers
         Call New Suppliers().GetSuppliers(all)

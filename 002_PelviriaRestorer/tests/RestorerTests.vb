@@ -141,6 +141,7 @@ Public Class RestorerTests
         Dim form = OpenForm()
         Restore(form, "Pelviria_Broken.bak")
         Assert.Equal({"Restore Error"}, messages.ToArray())
+        Assert.StartsWith("Error: ", Find(Of Label)(form, "lblStatus").Text)
         Assert.False(Find(Of Button)(form, "btnRestore").Enabled)
         Assert.Equal("&Close", Find(Of Button)(form, "btnCancel").Text)
         Assert.Equal("still.here", RenreTo.dsUsers.GetUserById(userId).UserName)
