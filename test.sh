@@ -1,24 +1,24 @@
 #!/usr/bin/env bash
 # Builds every part and runs all tests under Mono against the SQL Server stand-in, which it starts
-# on 127.0.0.1,14330 with fresh Pelviria and PelviriaDemo catalogs from 001_RenreTo/sql/Pelviria.sql.
+# on 127.0.0.1,14330 with fresh Pelviria and PelviriaDemo catalogs from RenreTo/sql/Pelviria.sql.
 # Prints "N passed, N failed" last.
 set -u
 cd "$(dirname "$0")"
 ROOT="$PWD"
 export MONO_IOMAP=all
 XUNIT="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-TESTS="001_RenreTo/tests/RenreTo.Tests.vbproj 002_PelviriaRestorer/tests/PelviriaRestorer.Tests.vbproj 003_GalleRio/tests/GalleRio.Tests.csproj 004_AxGalleRio/tests/AxGalleRio.Tests.csproj"
+TESTS="RenreTo/tests/RenreTo.Tests.vbproj PelviriaRestorer/tests/PelviriaRestorer.Tests.vbproj GalleRio/tests/GalleRio.Tests.csproj AxGalleRio/tests/AxGalleRio.Tests.csproj"
 fail_build() { echo "build failed: $1"; echo "0 passed, 1 failed"; exit 1; }
 dotnet build stubs/SqlServer/SqlServer.csproj -nologo -v q || fail_build stubs/SqlServer
-dotnet build 002_PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || fail_build 002_PelviriaRestorer
-dotnet build 004_AxGalleRio/example/EditorExample.csproj -nologo -v q || fail_build EditorExample
-dotnet build 001_RenreTo/example/RenreToExample.vbproj -nologo -v q || fail_build RenreToExample
+dotnet build PelviriaRestorer/src/PelviriaRestorer.vbproj -nologo -v q || fail_build PelviriaRestorer
+dotnet build AxGalleRio/example/EditorExample.csproj -nologo -v q || fail_build EditorExample
+dotnet build RenreTo/example/RenreToExample.vbproj -nologo -v q || fail_build RenreToExample
 for p in $TESTS; do dotnet build "$p" -nologo -v q || fail_build "$p"; done
 
 rm -rf run/test && mkdir -p run/test/registry
 export MONO_REGISTRY_PATH="$ROOT/run/test/registry"
 dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll --port 14330 --data run/test/sql \
-  --script Pelviria=001_RenreTo/sql/Pelviria.sql --script PelviriaDemo=001_RenreTo/sql/Pelviria.sql > run/test/sqlserver.log 2>&1 &
+  --script Pelviria=RenreTo/sql/Pelviria.sql --script PelviriaDemo=RenreTo/sql/Pelviria.sql > run/test/sqlserver.log 2>&1 &
 SERVER=$!
 trap 'kill $SERVER 2>/dev/null' EXIT
 for i in $(seq 1 60); do grep -q listening run/test/sqlserver.log && break; sleep 0.5; done
