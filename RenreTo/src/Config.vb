@@ -120,9 +120,9 @@ Public Class Config
 				' missing value adds an empty segment.
 				Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
-				' For example, ServerName SRV1, DatabaseName Shop, Username u and Password p give
-				' "Data Source=SRV1;Initial Catalog=Shop;User ID=u;Password=p".
-				Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & Key.GetValue("DatabaseName") & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
+					' For example, ServerName SRV1, DatabaseName Shop, Username u and Password p give
+					' "Data Source=SRV1;Initial Catalog=Shop;User ID=u;Password=p".
+					Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & Key.GetValue("DatabaseName") & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
 				End Using
 			Catch ex As Exception
 				Throw New Exception("Could not get PelviriaConnectionString() from registry - " & ex.Message)
@@ -135,9 +135,9 @@ Public Class Config
 			Try
 				Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
-				' Server and credentials are the same as the live connection; only the catalog is
-				' fixed to PelviriaDemo.
-				Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & "PelviriaDemo" & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
+					' Server and credentials are the same as the live connection; only the catalog is
+					' fixed to PelviriaDemo.
+					Return "Data Source=" & Key.GetValue("ServerName") & ";Initial Catalog=" & "PelviriaDemo" & ";User ID=" & Key.GetValue("Username") & ";Password=" & Key.GetValue("Password")
 				End Using
 			Catch ex As Exception
 				Throw New Exception("Could not get PelviriaConnectionString() from registry - " & ex.Message)
@@ -796,14 +796,14 @@ Public Class Config
 		Try
 			Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Pelviria\V3.x")
 
-			' Any value present in the registry is returned, including an empty string, which then
-			' hides the database value. Only an absent value falls through to the database.
-			If Not Key Is Nothing Then
-				Dim StrRegKeyValue As String = Key.GetValue(Mnemonic)
-				If Not StrRegKeyValue Is Nothing Then
-					Return StrRegKeyValue
+				' Any value present in the registry is returned, including an empty string, which then
+				' hides the database value. Only an absent value falls through to the database.
+				If Not Key Is Nothing Then
+					Dim StrRegKeyValue As String = Key.GetValue(Mnemonic)
+					If Not StrRegKeyValue Is Nothing Then
+						Return StrRegKeyValue
+					End If
 				End If
-			End If
 			End Using
 		Catch ex As Exception
 			' A registry read failure stops the lookup here rather than falling back to the
