@@ -90,10 +90,10 @@ Public Class Finance
 
     
     Public Sub InsertOrderPayment(ByVal OrderNo As Integer, _
-                                  ByVal CashAmount As Single, _
-                                  ByVal CardAmount As Single, _
-                                  ByVal ChequeAmount As Single, _
-                                  ByVal IFCBGCAmount As Single, _
+                                  ByVal CashAmount As Decimal, _
+                                  ByVal CardAmount As Decimal, _
+                                  ByVal ChequeAmount As Decimal, _
+                                  ByVal IFCBGCAmount As Decimal, _
                                   ByVal UserId As Integer)
 
         conn.ConnectionString = Globals.GetConnString()

@@ -276,5 +276,8 @@ Public Class OrdersTests
         Dim payment = adapter.GetData(id)(0)
         Assert.Equal(42.5D, payment.CardAmount)
         Assert.Equal(Now.Date, payment.DatePaid.Date)
+        ' Several hundred thousand with pence keeps its pence.
+        Call New Finance().InsertOrderPayment(orderNo, 345678.91D, 0, 0, 0, dsUsers.GetAdminUserId())
+        Assert.Equal(345721.41D, New Order().GetOrderDeposit(orderNo))
     End Sub
 End Class
